@@ -1,0 +1,365 @@
+Public Class RDiKo
+
+    ''' <summary>
+    ''' One FVV instance serves both sections. Each of Calculate_A and Calculate_B must copy its
+    ''' outputs right after Calculate_IN, before the other runs.
+    ''' </summary>
+    Dim vdhvd As New FVV
+    ''' <summary>
+    ''' Holds 0 or 1 and is flipped by a click on either picture. It picks the image, the size list
+    ''' vdhvd loads, and whether for_1 or for_7 is used for the expansion.
+    ''' </summary>
+    Public find_tips As Byte = 0
+
+    Private Sub podbor_a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles podbor_a.Click
+        Calculate_A(-1)
+    End Sub
+
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        Calculate_A(ComboBox1.SelectedIndex)
+    End Sub
+
+    Private Sub Calculate_A(ByVal index As Short)
+        If Test1() > 1 Then Exit Sub
+
+        vdhvd.IN_G = g.Text
+        vdhvd.IN_H = onum.Text
+        vdhvd.IN_T = t.Text
+
+        vdhvd.IN_MaxV = vmax_a.Text
+        vdhvd.IN_kSh = 0.1
+
+        vdhvd.Calculate_IN(index, 0)
+
+        g.Text = vdhvd.OUT_G
+        onum.Text = vdhvd.OUT_H
+        t.Text = vdhvd.OUT_T
+
+        vmax_a.Text = vdhvd.OUT_MaxV
+
+        srasch_a.Text = vdhvd.OUT_Sisk
+        z_a.Text = vdhvd.OUT_Z
+        s_a.Text = vdhvd.OUT_S
+        v_a.Text = vdhvd.OUT_V
+        ' Setting SelectedIndex raises SelectedIndexChanged only when the value changes. So this
+        ' re-enters Calculate_A once with vdhvd's index, and that nested call stops.
+        ComboBox1.SelectedIndex = vdhvd.ComboBox1.SelectedIndex
+    End Sub
+
+    Private Sub podbor_b_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles podbor_b.Click
+        Calculate_B(-1)
+    End Sub
+
+    Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
+        Calculate_B(ComboBox2.SelectedIndex)
+    End Sub
+    Private Sub Calculate_B(ByVal index As Short)
+        If Test1() > 1 Then Exit Sub
+
+        vdhvd.IN_G = g.Text
+        vdhvd.IN_H = onum.Text
+        vdhvd.IN_T = t.Text
+
+        vdhvd.IN_MaxV = vmax_b.Text
+        vdhvd.IN_kSh = 0.1
+
+        vdhvd.Calculate_IN(index, 0)
+
+        g.Text = vdhvd.OUT_G
+        onum.Text = vdhvd.OUT_H
+        t.Text = vdhvd.OUT_T
+
+        vmax_b.Text = vdhvd.OUT_MaxV
+
+        srasch_b.Text = vdhvd.OUT_Sisk
+        z_b.Text = vdhvd.OUT_Z
+        s_b.Text = vdhvd.OUT_S
+        v_b.Text = vdhvd.OUT_V
+        ComboBox2.SelectedIndex = vdhvd.ComboBox1.SelectedIndex
+    End Sub
+
+    Private Sub Calculate()
+        ' Both sections are recomputed first. The fitting is computed only when A is strictly
+        ' larger than B and neither area is zero; otherwise every result is reset to 0.
+        Calculate_A(ComboBox1.SelectedIndex)
+        Calculate_B(ComboBox2.SelectedIndex)
+
+        '================================СОЗДАЕМ ПРОХОДНОЙ УЧАСТОК===========================
+        If Val(s_a.Text) <= Val(s_b.Text) Then
+            clear_vv()
+            Exit Sub
+        End If
+
+        If Val(s_a.Text) = 0.0 Or Val(s_b.Text) = 0 Then
+            clear_vv()
+            Exit Sub
+        End If
+        '==================================При угле меньше 15 градусов======================================
+        Select Case find_tips
+            Case 0
+                ' for_3 ignores n1. g_o is 0, so betta2 is 0. With S_B/S_A = 0.5: 0.1125 − 0.125 −
+                ' 0.025 + 0.38 = 0.3425, returned as 0.34.
+                kms_dk_k.Text = for_3(Val(s_b.Text), 0, Val(s_a.Text), 0, Val(g.Text))
+                ' Passing s_b as s_o makes n1 equal n. With n = 0.5: (1 − 0.707 + 0.05) × 1.7 ×
+                ' 0.25 ≈ 0.146, returned as 0.15.
+                kms_dk_d.Text = for_1(Val(s_b.Text), Val(s_b.Text), Val(s_a.Text), 0, Val(g.Text))
+                ' Both losses use z_b, the dynamic pressure of the smaller section B. Example: KMS
+                ' 0.34 × 40 Pa = 13.6 Pa, shown to one decimal.
+                mes_dk_k.Text = kms_dk_k.Text * z_b.Text
+                mes_dk_d.Text = kms_dk_d.Text * z_b.Text
+                mes_dk_k.Text = Math.Round(CDbl(mes_dk_k.Text), 1)
+                mes_dk_d.Text = Math.Round(CDbl(mes_dk_d.Text), 1)
+            Case 1
+                kms_dk_k.Text = for_3(Val(s_b.Text), 0, Val(s_a.Text), 0, Val(g.Text))
+                ' With n = n1 = 0.5: (1 − 0.5 + 0.05) × 1.5 × 0.25 = 0.206, returned as 0.21.
+                kms_dk_d.Text = for_7(Val(s_b.Text), Val(s_b.Text), Val(s_a.Text), 0, Val(g.Text))
+
+                mes_dk_k.Text = kms_dk_k.Text * z_b.Text
+                mes_dk_d.Text = kms_dk_d.Text * z_b.Text
+                mes_dk_k.Text = Math.Round(CDbl(mes_dk_k.Text), 1)
+                mes_dk_d.Text = Math.Round(CDbl(mes_dk_d.Text), 1)
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Areas arrive as Long. The ratios are rounded to two decimals before the formula, and the
+    ''' result is rounded to two decimals again.
+    ''' </summary>
+    Private Function for_1(ByVal s_p As Long, ByVal s_o As Long, ByVal s_u As Long, ByVal g_o As Long, ByVal g_u As Long) As Decimal
+        Dim n, n1, betta2 As Decimal
+        n = s_p / s_u
+        n1 = s_o / s_u
+        betta2 = g_o / g_u
+        n = Math.Round(n, 2)
+        n1 = Math.Round(n1, 2)
+        betta2 = Math.Round(betta2, 2)
+        Dim km As Decimal = 0.0
+        ' ВСН 353-86 формула 1
+        km = (1 - n ^ 0.5 + 0.5 * betta2 + 0.05) * (1.7 + (((1 / (2 * n1)) - 1) * betta2) - ((n + n1) * betta2) ^ 0.5) * (n / (1 - betta2)) ^ 2
+        km = Math.Round(km, 2)
+        Return km
+    End Function
+
+    Private Function for_3(ByVal s_p As Long, ByVal s_o As Long, ByVal s_u As Long, ByVal g_o As Long, ByVal g_u As Long) As Decimal
+        Dim n, n1, betta2 As Decimal
+        n = s_p / s_u
+        n1 = s_o / s_u
+        betta2 = g_o / g_u
+        n = Math.Round(n, 2)
+        n1 = Math.Round(n1, 2)
+        betta2 = Math.Round(betta2, 2)
+        Dim km As Decimal = 0.0
+        ' ВСН 353-86 формула 3
+        km = 0.45 * (n / (1 - betta2)) ^ 2 + ((0.6 - 1.7 * n) * n / (1 - betta2)) - (0.25 - 0.9 * n ^ 2) + 0.19 * (1 - betta2) / n
+        km = Math.Round(km, 2)
+        Return km
+    End Function
+
+    Private Function for_7(ByVal s_p As Long, ByVal s_o As Long, ByVal s_u As Long, ByVal g_o As Long, ByVal g_u As Long) As Decimal
+        Dim n, n1, betta2 As Decimal
+        n = s_p / s_u
+        n1 = s_o / s_u
+        betta2 = g_o / g_u
+        n = Math.Round(n, 2)
+        n1 = Math.Round(n1, 2)
+        betta2 = Math.Round(betta2, 2)
+        Dim km As Decimal = 0.0
+        ' ВСН 353-86 формула 7
+        km = ((1 - n + 0.5 * betta2 + 0.05)) * (1.5 + (((1 / (2 * n1)) - 1) * betta2) - (((n + n1) * betta2) ^ 0.5)) * (n / (1 - betta2)) ^ 2
+        km = Math.Round(km, 2)
+        Return km
+    End Function
+
+    Public Sub Starting()
+        clear_vv()
+        vdhvd.Starting()
+        Select Case find_tips
+            Case 0
+                LPK.ImageIndex = 0
+                LPD.ImageIndex = 0
+                vdhvd.Findkrug()
+            Case 1
+                LPK.ImageIndex = 1
+                LPD.ImageIndex = 1
+                vdhvd.FindPryamoug()
+        End Select
+
+        ' Both lists are filled from vdhvd.ComboBox1 in the same order, because their indices are
+        ' passed straight to Calculate_IN.
+        ComboBox1.Items.Clear()
+        ComboBox2.Items.Clear()
+
+        Dim crg As Object
+        For Each crg In vdhvd.ComboBox1.Items
+            ComboBox1.Items.Add(crg)
+            ComboBox2.Items.Add(crg)
+        Next
+    End Sub
+
+    Private Sub Me_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Starting()
+    End Sub
+
+    Private Sub raschet_dk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles raschet.Click
+        Calculate()
+    End Sub
+
+    Private Sub KPR(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles vmax_a.KeyPress, vmax_b.KeyPress, g.KeyPress, t.KeyPress, onum.KeyPress
+        ' Tag lists the characters each box accepts. Backspace and Enter always pass.
+        If sender.Tag.ToString.Contains(e.KeyChar.ToString) Or (e.KeyChar = Chr(8) Or e.KeyChar = ChrW(Keys.Enter)) Then
+            e.Handled = False
+        Else : e.Handled = True
+        End If
+        ' Any key press, even a rejected one, resets all results so none outlasts an input change.
+        clear_vv()
+    End Sub
+
+    Private Sub clear_vv()
+        srasch_a.Text = "0"
+        s_a.Text = "0"
+        v_a.Text = "0"
+        z_a.Text = "0"
+        srasch_b.Text = "0"
+        s_b.Text = "0"
+        v_b.Text = "0"
+        z_b.Text = "0"
+
+        kms_dk_d.Text = "0"
+        kms_dk_k.Text = "0"
+        mes_dk_d.Text = "0"
+        mes_dk_k.Text = "0"
+    End Sub
+
+    Private Sub Decimaler(ByVal sender As Object, ByVal e As System.EventArgs) Handles vmax_a.Leave, vmax_b.Leave, g.Leave, t.Leave, onum.Leave
+        Try
+            sender.text = CDec(sender.text)
+        Catch ex As Exception
+            ' Val reads up to the first character it cannot parse, so such text becomes its
+            ' leading number or 0.
+            sender.text = CDec(Val(sender.text))
+        End Try
+    End Sub
+
+    Private Sub Pics_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LPK.Click, LPD.Click
+        Select Case find_tips
+            Case 0
+                find_tips = 1
+            Case 1
+                find_tips = 0
+        End Select
+        Starting()
+    End Sub
+
+    ''' <summary>
+    ''' Parses and clamps the shared inputs in place: velocity limit 0.01–15, flow 0–max_g,
+    ''' temperature −120–120, altitude 0–5000. Returns 2 when max_g is 0, otherwise 1 if ComboBox1
+    ''' has no selection, otherwise 0. Callers stop only on values above 1.
+    ''' </summary>
+    Private Function Test1() As Byte
+        Dim input1 As Integer
+        Dim input2 As Single
+        Dim input3 As Single
+        Dim input4 As Integer
+        '--------------------------------------------------
+        Dim min1 As Integer
+        Dim inputM2, minsm As Single
+        Dim min4 As Integer
+        '--------------------------------------------------
+        Dim Result_Test As Byte = 2
+
+        Try
+            ' Flow and altitude are held as Integer, so their clamps work on whole numbers.
+            input1 = CDec(g.Text)
+        Catch ex As Exception
+            input1 = Val(g.Text)
+            g.Text = input1
+        End Try
+
+        Try
+            input2 = CDec(vmax_a.Text)
+        Catch ex As Exception
+            vmax_a.Text.Replace(",", ".")
+            input2 = Val(vmax_a.Text)
+            vmax_a.Text = input2
+        End Try
+
+        Try
+            input2 = CDec(vmax_b.Text)
+        Catch ex As Exception
+            vmax_b.Text.Replace(",", ".")
+            input2 = Val(vmax_b.Text)
+            vmax_b.Text = input2
+        End Try
+
+        Try
+            input3 = CDec(t.Text)
+        Catch ex As Exception
+            t.Text.Replace(",", ".")
+            input3 = Val(t.Text)
+            t.Text = input3
+        End Try
+
+        Try
+            input4 = CDec(onum.Text)
+        Catch ex As Exception
+            input4 = Val(onum.Text)
+            onum.Text = input4
+        End Try
+
+        '-----------------------------------
+        inputM2 = input2
+        If (inputM2 < 0.01) Then
+            inputM2 = 0.01
+            vmax_a.Text = inputM2
+        End If
+        If (inputM2 > 15) Then
+            inputM2 = 15
+            vmax_a.Text = inputM2
+        End If
+        min1 = input1
+        ' The flow ceiling comes from vdhvd for the clamped velocity limit, so it is read after
+        ' that clamp.
+        Dim max_g As Single = vdhvd.maxmax_g(inputM2)
+        If (min1 < 0) Then
+            min1 = 0
+            g.Text = min1
+        End If
+        If (min1 > max_g) Then
+            min1 = max_g
+            g.Text = min1
+        End If
+
+        '-----------------------------------
+        minsm = input3
+        If (minsm < -120) Then
+            minsm = -120
+            t.Text = minsm
+        End If
+        If (minsm > 120) Then
+            minsm = 120
+            t.Text = minsm
+        End If
+        '-----------------------------
+        min4 = input4
+        If (min4 < 0) Then
+            min4 = 0
+            onum.Text = min4
+        End If
+        If (min4 > 5000) Then
+            min4 = 5000
+            onum.Text = min4
+        End If
+        '----------------------------------
+        If ComboBox1.SelectedIndex = -1 Then
+            Result_Test = 1
+        Else
+            Result_Test = 0
+        End If
+
+        If max_g = 0.0 Then Result_Test = 2
+        Return Result_Test
+    End Function
+
+    Private Function Test2() As Byte
+    End Function
+End Class

@@ -1,0 +1,60 @@
+Partial Class VSN
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents VibEl As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox21 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox22 As System.Windows.Forms.GroupBox
+    Friend WithEvents B12 As System.Windows.Forms.Button
+    Friend WithEvents vsnpic As System.Windows.Forms.ImageList
+    Friend WithEvents B15 As System.Windows.Forms.Button
+    Friend WithEvents B14 As System.Windows.Forms.Button
+    Friend WithEvents B13 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox23 As System.Windows.Forms.GroupBox
+    Friend WithEvents B4 As System.Windows.Forms.Button
+    Friend WithEvents B7 As System.Windows.Forms.Button
+    Friend WithEvents B6 As System.Windows.Forms.Button
+    Friend WithEvents B5 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents B8 As System.Windows.Forms.Button
+    Friend WithEvents B11 As System.Windows.Forms.Button
+    Friend WithEvents B10 As System.Windows.Forms.Button
+    Friend WithEvents B9 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents B0 As System.Windows.Forms.Button
+    Friend WithEvents B3 As System.Windows.Forms.Button
+    Friend WithEvents B2 As System.Windows.Forms.Button
+    Friend WithEvents B1 As System.Windows.Forms.Button
+    Friend WithEvents RasEl As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox49 As System.Windows.Forms.GroupBox
+    Protected WithEvents XV_SA As System.Windows.Forms.Label
+    Protected WithEvents XV_A As System.Windows.Forms.Label
+    Protected WithEvents XV_B As System.Windows.Forms.Label
+    Protected WithEvents XV_C As System.Windows.Forms.Label
+    Protected WithEvents XV_D As System.Windows.Forms.Label
+    Protected WithEvents XV_SB As System.Windows.Forms.Label
+    Protected WithEvents XV_SD As System.Windows.Forms.Label
+    Protected WithEvents XV_SC As System.Windows.Forms.Label
+    Friend WithEvents XXX_V As System.Windows.Forms.Label
+    Friend WithEvents GroupBox50 As System.Windows.Forms.GroupBox
+    Protected WithEvents XN_SA As System.Windows.Forms.Label
+    Protected WithEvents XN_A As System.Windows.Forms.Label
+    Protected WithEvents XN_B As System.Windows.Forms.Label
+    Protected WithEvents XN_C As System.Windows.Forms.Label
+    Protected WithEvents XN_D As System.Windows.Forms.Label
+    Protected WithEvents XN_SB As System.Windows.Forms.Label
+    Protected WithEvents XN_SD As System.Windows.Forms.Label
+    Protected WithEvents XN_SC As System.Windows.Forms.Label
+    Friend WithEvents XXX_N As System.Windows.Forms.Label
+    Friend WithEvents X_Combo_D As System.Windows.Forms.ComboBox
+    Friend WithEvents X_Combo_C As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox48 As System.Windows.Forms.GroupBox
+    Friend WithEvents OUTTEXT8 As System.Windows.Forms.TextBox
+    Friend WithEvents X_ras_N_AB As System.Windows.Forms.Button
+    Friend WithEvents X_Combo_B As System.Windows.Forms.ComboBox
+    Friend WithEvents X_Combo_A As System.Windows.Forms.ComboBox
+    Protected WithEvents Label195 As System.Windows.Forms.Label
+    Protected WithEvents X_s_D As System.Windows.Forms.TextBox
+    Protected WithEvents X_CCC As System.Windows.Forms.Label
+
+End Class

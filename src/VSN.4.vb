@@ -1,0 +1,352 @@
+Option Explicit On
+
+Partial Public Class VSN
+    Inherits System.Windows.Forms.UserControl
+
+#Region "Рассчет"
+
+    ''' <summary>
+    ''' Both ratios are rounded to two places before use, e.g. s_o/s_u = 0.5 and g_o/g_u = 0.5 give
+    ''' a ratio of 1 and 1 - 0.42 + 0.81 - 0.06 = 1.33. A zero s_u or g_u makes the Decimal
+    ''' constructor throw OverflowException, and a ratio that rounds to 0 makes the Decimal division
+    ''' throw DivideByZeroException.
+    ''' </summary>
+    Private Function for_9(ByVal s_p As Long, ByVal s_o As Long, ByVal s_u As Long, _
+                           ByVal g_o As Long, ByVal g_u As Long) As Decimal
+        Dim ENV_Gp As New Decimal(s_p / s_u) ' Принудительное округление
+        Dim ENV_So As New Decimal(s_o / s_u) ' Принудительное округление
+        Dim ENV_Go As New Decimal(g_o / g_u) ' Принудительное округление
+
+        ENV_Gp = Decimal.Round(ENV_Gp, 2) 'округляем
+        ENV_So = Decimal.Round(ENV_So, 2) 'округляем
+        ENV_Go = Decimal.Round(ENV_Go, 2) 'округляем
+
+        Dim env_kmp As New Decimal
+
+        env_kmp = ((ENV_So / ENV_Go) ^ 2) - (0.42 * (ENV_So / ENV_Go)) + _
+            0.81 - (0.06 * ((ENV_Go / ENV_So) ^ 2))
+
+        ' Decimal.Round uses banker's rounding, so an exact midpoint such as 0.125 becomes 0.12.
+        env_kmp = Decimal.Round(env_kmp, 2)
+
+        Return env_kmp
+
+    End Function
+
+    ''' <summary>
+    ''' Same ratios as for_9 with other coefficients; a ratio of 1 gives 1 - 1.24 + 0.74 - 0.033 =
+    ''' 0.467, returned as 0.47.
+    ''' </summary>
+    Private Function for_10(ByVal s_p As Long, ByVal s_o As Long, ByVal s_u As Long, _
+                            ByVal g_o As Long, ByVal g_u As Long) As Decimal
+        Dim ENV_Gp As New Decimal(s_p / s_u) ' Принудительное округление
+        Dim ENV_So As New Decimal(s_o / s_u) ' Принудительное округление
+        Dim ENV_Go As New Decimal(g_o / g_u) ' Принудительное округление
+
+        ENV_Gp = Decimal.Round(ENV_Gp, 2) 'округляем
+        ENV_So = Decimal.Round(ENV_So, 2) 'округляем
+        ENV_Go = Decimal.Round(ENV_Go, 2) 'округляем
+
+        Dim env_kmp As New Decimal
+
+        env_kmp = ((ENV_So / ENV_Go) ^ 2) - (1.24 * (ENV_So / ENV_Go)) + _
+            0.74 - (0.033 * (ENV_Go / ENV_So))
+
+        env_kmp = Decimal.Round(env_kmp, 2)
+
+        Return env_kmp
+
+    End Function
+
+    ''' <summary>
+    ''' Integer arguments still divide as Double. With b = h and r = b/2 the exponent is 1, giving
+    ''' 0.25 * (1.07e - 1)^2 = 0.91; with r = 0 it gives 11.92. An h of zero makes b/h infinite, and
+    ''' the conversion to Decimal throws OverflowException.
+    ''' </summary>
+    Private Function ops_90(ByVal b As Integer, ByVal h As Integer, ByVal r As Integer) As Decimal
+
+        ops_90 = 0.25 * ((b / h) ^ 0.25) * ((1.07 * (2.7182818 ^ (2 / ((2 * r / b) + 1))) - 1) ^ 2)
+        ops_90 = Decimal.Round(ops_90, 2)
+
+    End Function
+
+    ''' <summary>
+    ''' The same curve as ops_90 scaled by 0.171/0.25, about 0.684 of it before rounding.
+    ''' </summary>
+    Private Function ops_45(ByVal b As Integer, ByVal h As Integer, ByVal r As Integer) As Decimal
+
+        ops_45 = 0.171 * ((b / h) ^ 0.25) * ((1.07 * (2.7182818 ^ (2 / ((2 * r / b) + 1))) - 1) ^ 2)
+        ops_45 = Decimal.Round(ops_45, 2)
+
+    End Function
+
+    Private Function oks_90() As Decimal
+
+        oks_90 = 0.35D
+
+    End Function
+
+    Private Function oks_45() As Decimal
+
+        oks_45 = 0.23D
+
+    End Function
+
+#End Region
+
+#Region "Изменения в интерфейсе"
+
+    ''' <summary>
+    ''' Called on load and on every branch button click, so every field returns to "0" and the
+    ''' calculate buttons stay disabled until the check passes.
+    ''' </summary>
+    Sub Starting()
+
+        X_G_A.Text = "0"
+        X_G_B.Text = "0"
+        X_G_C.Text = "0"
+        X_G_D.Text = "0"
+
+        X_s_A.Text = "0"
+        X_v_A.Text = "0"
+        X_din_A.Text = "0"
+        X_s_B.Text = "0"
+        X_v_B.Text = "0"
+        X_din_B.Text = "0"
+        X_s_C.Text = "0"
+        X_v_C.Text = "0"
+        X_din_C.Text = "0"
+        X_s_D.Text = "0"
+        X_v_D.Text = "0"
+        X_din_D.Text = "0"
+
+        X_kms_N_AB.Text = "0"
+        X_kms_N_AC.Text = "0"
+        X_kms_N_AD.Text = "0"
+
+        X_kms_V_AB.Text = "0"
+        X_kms_V_AC.Text = "0"
+        X_kms_V_AD.Text = "0"
+
+        X_mes_N_AB.Text = "0"
+        X_mes_N_AC.Text = "0"
+        X_mes_N_AD.Text = "0"
+
+        X_mes_V_AB.Text = "0"
+        X_mes_V_AC.Text = "0"
+        X_mes_V_AD.Text = "0"
+
+        X_ras_N_AB.Enabled = False
+        X_ras_N_AC.Enabled = False
+        X_ras_N_AD.Enabled = False
+        X_ras_V_AB.Enabled = False
+        X_ras_V_AC.Enabled = False
+        X_ras_V_AD.Enabled = False
+
+        ' The item lists are copied after this call, so they hold whatever it leaves in ComboBox1.
+        vdhvd.Starting()
+
+        ' Clearing first keeps repeated calls from duplicating items, and it also drops the
+        ' selection, so Test1 returns 1 until all four lists are picked again.
+        X_Combo_A.Items.Clear()
+        X_Combo_B.Items.Clear()
+        X_Combo_C.Items.Clear()
+        X_Combo_D.Items.Clear()
+        Dim o As Object
+
+        For Each o In vdhvd.ComboBox1.Items
+            X_Combo_A.Items.Add(o)
+            X_Combo_B.Items.Add(o)
+            X_Combo_C.Items.Add(o)
+            X_Combo_D.Items.Add(o)
+        Next
+
+        ' Both group boxes share the position (3, 3); only one of them is visible at a time.
+        VibEl.Location = New Point(3, 3) : RasEl.Visible = False : VibEl.Visible = True
+
+    End Sub
+
+    Private Sub Me_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Starting()
+    End Sub
+
+    Private Sub B0_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles B0.MouseEnter, B1.MouseEnter, B2.MouseEnter, B3.MouseEnter, B4.MouseEnter, B5.MouseEnter, B6.MouseEnter, B7.MouseEnter, B8.MouseEnter, B9.MouseEnter, B10.MouseEnter, B11.MouseEnter, B12.MouseEnter, B13.MouseEnter, B14.MouseEnter, B15.MouseEnter
+        ' LOPIS shows r_dann8 as it stands after vibor_formul.
+        vibor_formul(sender.tag)
+        LOPIS.Text = r_dann8
+    End Sub
+
+    Private Sub B0_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles B0.MouseLeave, B1.MouseLeave, B2.MouseLeave, B3.MouseLeave, B4.MouseLeave, B5.MouseLeave, B6.MouseLeave, B7.MouseLeave, B8.MouseLeave, B9.MouseLeave, B10.MouseLeave, B11.MouseLeave, B12.MouseLeave, B13.MouseLeave, B14.MouseLeave, B15.MouseLeave
+        LOPIS.Text = ""
+    End Sub
+
+    Private Sub B0_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles B0.Click, B1.Click, B2.Click, B3.Click, B4.Click, B5.Click, B6.Click, B7.Click, B8.Click, B9.Click, B10.Click, B11.Click, B12.Click, B13.Click, B14.Click, B15.Click
+
+        vibor_formul(sender.tag)
+
+        Starting()
+
+        OUTTEXT8.Clear()
+        OUTTEXT8.AppendText("Модуль расчета ответвлений" & vbCrLf)
+        OUTTEXT8.AppendText("по ВСН 353-86 - активирован!" & vbCrLf)
+        OUTTEXT8.AppendText("1.Введите данные" & vbCrLf)
+        OUTTEXT8.AppendText("2.Нажмите кнопку [Подготовка и проверка...]" & vbCrLf)
+        OUTTEXT8.AppendText("3.После проверки корректности кнопки для расчета КМС будут активированы" & vbCrLf)
+
+        OUTTEXT8.AppendText("4.В этом окне будут выведены исходные данные используемые в расчеты и ссылки на таблицы в ВСН 353-86, для возможности самостоятельной проверки результатов!" & vbCrLf)
+        OUTTEXT8.AppendText("5.ВНИМАНИЕ! Программа производит расчет по формулам, поэтому результаты могут незначительно отличаться от табличных." & vbCrLf)
+
+        ' The button Tag doubles as an image index, so each of B0..B15 needs an integer Tag within
+        ' both image lists.
+        XXX_N.ImageIndex = sender.tag
+        XXX_V.ImageIndex = sender.tag
+
+        RasEl.Location = New Point(3, 3) : VibEl.Visible = False : RasEl.Visible = True
+
+    End Sub
+
+    Private Sub KPR(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles X_G_A.KeyPress, X_G_B.KeyPress, X_G_C.KeyPress, X_G_D.KeyPress, X_vmax.KeyPress, X_t.KeyPress, onum.KeyPress
+        ' Each box's Tag lists its allowed characters; Backspace and Enter always pass. Pasted
+        ' text is not filtered by KeyPress, which is why the values are parsed again on Leave and
+        ' in Test1.
+        If (sender.Tag.ToString.Contains(e.KeyChar.ToString) Or ((e.KeyChar = Chr(Keys.Back)) Or (e.KeyChar = Chr(Keys.Enter)))) Then
+            e.Handled = False
+        Else
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub Decimaler(ByVal sender As Object, ByVal e As System.EventArgs) Handles X_G_A.Leave, X_G_B.Leave, X_G_C.Leave, X_vmax.Leave, X_t.Leave, onum.Leave
+
+        Try
+
+            sender.text = CDec(sender.text)
+
+        Catch ex As Exception
+
+            ' Val reads only a leading number with "." as separator, so "12abc" becomes 12 and an
+            ' empty box becomes 0.
+            sender.text = CDec(Val(sender.text))
+
+        End Try
+
+    End Sub
+
+    Private Sub spisok_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles spisok.Click
+        VibEl.Location = New Point(3, 3) : RasEl.Visible = False : VibEl.Visible = True
+    End Sub
+
+#End Region
+
+    ''' <summary>
+    ''' Returns 0 when the inputs are usable, 1 when a list has no selection, and 2 when g_max is
+    ''' zero, which overrides 1.
+    ''' </summary>
+    Private Function Test1() As Byte
+        Dim g_val, o_val As Integer
+        Dim v_val, t_val As Single
+        Dim o_lim As Integer
+        Dim g_max, v_lim, t_lim As Single
+        Dim rez As Byte = 2
+
+        Try
+            ' CInt rounds half to even, so "2.5" is stored as 2.
+            g_val = CInt(CDec(X_G_A.Text))
+        Catch ex As Exception
+            g_val = CInt(Val(X_G_A.Text))
+            X_G_A.Text = CStr(g_val)
+        End Try
+
+        Try
+            g_val = CInt(CDec(X_G_B.Text))
+        Catch ex As Exception
+            g_val = CInt(Val(X_G_B.Text))
+            X_G_B.Text = CStr(g_val)
+        End Try
+
+        Try
+            g_val = CInt(CDec(X_G_C.Text))
+        Catch ex As Exception
+            g_val = CInt(Val(X_G_C.Text))
+            X_G_C.Text = CStr(g_val)
+        End Try
+
+        Try
+            g_val = CInt(CDec(X_G_D.Text))
+        Catch ex As Exception
+            g_val = CInt(Val(X_G_D.Text))
+            X_G_D.Text = CStr(g_val)
+        End Try
+
+        Try
+            v_val = CSng(CDec(X_vmax.Text))
+        Catch ex As Exception
+            X_vmax.Text.Replace(",", ".")
+            v_val = CSng(Val(X_vmax.Text))
+            X_vmax.Text = CStr(v_val)
+        End Try
+
+        Try
+            t_val = CSng(CDec(X_t.Text))
+        Catch ex As Exception
+            X_t.Text.Replace(",", ".")
+            t_val = CSng(Val(X_t.Text))
+            X_t.Text = CStr(t_val)
+        End Try
+
+        Try
+            o_val = CInt(CDec(onum.Text))
+        Catch ex As Exception
+            o_val = CInt(Val(onum.Text))
+            onum.Text = CStr(o_val)
+        End Try
+
+        ' Speed is limited to 0.01..15, temperature to -120..120 and count to 0..5000. A box is
+        ' rewritten only when its value is clamped.
+        v_lim = v_val
+        If v_lim < 0.01 Then
+            v_lim = 0.01F
+            X_vmax.Text = CStr(v_lim)
+        End If
+        If v_lim > 15 Then
+            v_lim = 15
+            X_vmax.Text = CStr(v_lim)
+        End If
+
+        ' Only the clamped speed feeds maxmax_g.
+        g_max = vdhvd.maxmax_g(v_lim)
+
+        t_lim = t_val
+        If t_lim < -120 Then
+            t_lim = -120
+            X_t.Text = CStr(t_lim)
+        End If
+        If t_lim > 120 Then
+            t_lim = 120
+            X_t.Text = CStr(t_lim)
+        End If
+
+        o_lim = o_val
+        If o_lim < 0 Then
+            o_lim = 0
+            onum.Text = CStr(o_lim)
+        End If
+        If o_lim > 5000 Then
+            o_lim = 5000
+            onum.Text = CStr(o_lim)
+        End If
+
+        If X_Combo_A.SelectedIndex = -1 Or X_Combo_B.SelectedIndex = -1 Or X_Combo_C.SelectedIndex = -1 Or X_Combo_D.SelectedIndex = -1 Then
+            rez = 1
+        Else
+            rez = 0
+        End If
+
+        If g_max = 0 Then
+            rez = 2
+        End If
+
+        Return rez
+    End Function
+
+End Class
