@@ -109,7 +109,7 @@ Public Class VC2
 
 
     Private Sub MODUL_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Fvv1.VisibleChanged, Vsn1.VisibleChanged, Zont1.VisibleChanged, DrDi1.VisibleChanged _
-    , Ve1.VisibleChanged, Logic1.VisibleChanged, ReSe1.VisibleChanged, Rvv1.VisibleChanged, Ro1.VisibleChanged, DrKl1.VisibleChanged, Kalor1.VisibleChanged
+    , Ve1.VisibleChanged, Logic1.VisibleChanged, RDiKo1.VisibleChanged, ReSe1.VisibleChanged, Rvv1.VisibleChanged, Ro1.VisibleChanged, DrKl1.VisibleChanged, Kalor1.VisibleChanged
 
         ' Starting is called late-bound, so every module handled here must expose a public
         ' Starting method or a MissingMemberException is thrown. It runs each time a module

@@ -452,4 +452,45 @@ Partial Public Class VSN
         X_Combo_D.Tag = vdhvd.OUT_aaa
     End Sub
 
+    ''' <summary>
+    ''' Подбор воздуховода по расходу: index -1 means search in FVV.Calculate_IN.
+    ''' </summary>
+    Private Sub podbor_X_A()
+        calculate_A(-1)
+    End Sub
+    Private Sub podbor_X_B()
+        calculate_B(-1)
+    End Sub
+    Private Sub podbor_X_C()
+        calculate_C(-1)
+    End Sub
+    Private Sub podbor_X_D()
+        calculate_D(-1)
+    End Sub
+
+    ''' <summary>
+    ''' Расчет для воздуховода, выбранного в списке. Nothing happens while the list has no
+    ''' selection, for example while Starting clears it.
+    ''' </summary>
+    Private Sub raschet_X_A()
+        If X_Combo_A.SelectedIndex = -1 Then Exit Sub
+        If Test1() > 1 Then Exit Sub
+        calculate_A(X_Combo_A.SelectedIndex)
+    End Sub
+    Private Sub raschet_X_B()
+        If X_Combo_B.SelectedIndex = -1 Then Exit Sub
+        If Test1() > 1 Then Exit Sub
+        calculate_B(X_Combo_B.SelectedIndex)
+    End Sub
+    Private Sub raschet_X_C()
+        If X_Combo_C.SelectedIndex = -1 Then Exit Sub
+        If Test1() > 1 Then Exit Sub
+        calculate_C(X_Combo_C.SelectedIndex)
+    End Sub
+    Private Sub raschet_X_D()
+        If X_Combo_D.SelectedIndex = -1 Then Exit Sub
+        If Test1() > 1 Then Exit Sub
+        calculate_D(X_Combo_D.SelectedIndex)
+    End Sub
+
 End Class

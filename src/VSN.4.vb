@@ -120,28 +120,7 @@ Partial Public Class VSN
         X_v_D.Text = "0"
         X_din_D.Text = "0"
 
-        X_kms_N_AB.Text = "0"
-        X_kms_N_AC.Text = "0"
-        X_kms_N_AD.Text = "0"
-
-        X_kms_V_AB.Text = "0"
-        X_kms_V_AC.Text = "0"
-        X_kms_V_AD.Text = "0"
-
-        X_mes_N_AB.Text = "0"
-        X_mes_N_AC.Text = "0"
-        X_mes_N_AD.Text = "0"
-
-        X_mes_V_AB.Text = "0"
-        X_mes_V_AC.Text = "0"
-        X_mes_V_AD.Text = "0"
-
-        X_ras_N_AB.Enabled = False
-        X_ras_N_AC.Enabled = False
-        X_ras_N_AD.Enabled = False
-        X_ras_V_AB.Enabled = False
-        X_ras_V_AC.Enabled = False
-        X_ras_V_AD.Enabled = False
+        clear_X_ABCD()
 
         ' The item lists are copied after this call, so they hold whatever it leaves in ComboBox1.
         vdhvd.Starting()
@@ -164,6 +143,91 @@ Partial Public Class VSN
         ' Both group boxes share the position (3, 3); only one of them is visible at a time.
         VibEl.Location = New Point(3, 3) : RasEl.Visible = False : VibEl.Visible = True
 
+    End Sub
+
+    ''' <summary>
+    ''' Resets the junction results and disables the calculate buttons until the check passes
+    ''' again. The branch results are left as they are.
+    ''' </summary>
+    Private Sub clear_X_ABCD()
+        X_kms_N_AB.Text = "0"
+        X_kms_N_AC.Text = "0"
+        X_kms_N_AD.Text = "0"
+
+        X_kms_V_AB.Text = "0"
+        X_kms_V_AC.Text = "0"
+        X_kms_V_AD.Text = "0"
+
+        X_mes_N_AB.Text = "0"
+        X_mes_N_AC.Text = "0"
+        X_mes_N_AD.Text = "0"
+
+        X_mes_V_AB.Text = "0"
+        X_mes_V_AC.Text = "0"
+        X_mes_V_AD.Text = "0"
+
+        X_ras_N_AB.Enabled = False
+        X_ras_N_AC.Enabled = False
+        X_ras_N_AD.Enabled = False
+        X_ras_V_AB.Enabled = False
+        X_ras_V_AC.Enabled = False
+        X_ras_V_AD.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Resets one branch's results, and the junction results that depend on them.
+    ''' </summary>
+    Private Sub clear_XA()
+        X_s_A.Text = "0"
+        X_v_A.Text = "0"
+        X_din_A.Text = "0"
+        clear_X_ABCD()
+    End Sub
+    Private Sub clear_XB()
+        X_s_B.Text = "0"
+        X_v_B.Text = "0"
+        X_din_B.Text = "0"
+        clear_X_ABCD()
+    End Sub
+    Private Sub clear_XC()
+        X_s_C.Text = "0"
+        X_v_C.Text = "0"
+        X_din_C.Text = "0"
+        clear_X_ABCD()
+    End Sub
+    Private Sub clear_XD()
+        X_s_D.Text = "0"
+        X_v_D.Text = "0"
+        X_din_D.Text = "0"
+        clear_X_ABCD()
+    End Sub
+
+    ''' <summary>
+    ''' A and C belong to every layout and are never hidden; only B and D come and go.
+    ''' </summary>
+    Private Sub Show_ABC()
+        Show_vetv("B", True)
+        Show_vetv("D", False)
+    End Sub
+    Private Sub Show_ACD()
+        Show_vetv("B", False)
+        Show_vetv("D", True)
+    End Sub
+    Private Sub Show_ABCD()
+        Show_vetv("B", True)
+        Show_vetv("D", True)
+    End Sub
+
+    ''' <summary>
+    ''' Shows or hides every control of one branch: its row, its letter and arrow on both
+    ''' diagrams and its junction rows.
+    ''' </summary>
+    Private Sub Show_vetv(ByVal bukva As String, ByVal vid As Boolean)
+        For Each imya As String In New String() {"X_" & bukva & bukva, "X_G_", "X_Combo_", "X_podb_", "X_s_", "X_v_", "X_din_", _
+                                                 "XN_", "XN_S", "XV_", "XV_S", _
+                                                 "X_ras_N_A", "X_kms_N_A", "X_mes_N_A", "X_ras_V_A", "X_kms_V_A", "X_mes_V_A"}
+            Controls.Find(imya & bukva, True)(0).Visible = vid
+        Next
     End Sub
 
     Private Sub Me_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
