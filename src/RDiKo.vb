@@ -125,7 +125,7 @@ Public Class RDiKo
     ''' Areas arrive as Long. The ratios are rounded to two decimals before the formula, and the
     ''' result is rounded to two decimals again.
     ''' </summary>
-    Private Function for_1(ByVal s_p As Long, ByVal s_o As Long, ByVal s_u As Long, ByVal g_o As Long, ByVal g_u As Long) As Decimal
+    Friend Shared Function for_1(ByVal s_p As Long, ByVal s_o As Long, ByVal s_u As Long, ByVal g_o As Long, ByVal g_u As Long) As Decimal
         Dim n, n1, betta2 As Decimal
         n = s_p / s_u
         n1 = s_o / s_u
@@ -140,7 +140,7 @@ Public Class RDiKo
         Return km
     End Function
 
-    Private Function for_3(ByVal s_p As Long, ByVal s_o As Long, ByVal s_u As Long, ByVal g_o As Long, ByVal g_u As Long) As Decimal
+    Friend Shared Function for_3(ByVal s_p As Long, ByVal s_o As Long, ByVal s_u As Long, ByVal g_o As Long, ByVal g_u As Long) As Decimal
         Dim n, n1, betta2 As Decimal
         n = s_p / s_u
         n1 = s_o / s_u
@@ -155,7 +155,7 @@ Public Class RDiKo
         Return km
     End Function
 
-    Private Function for_7(ByVal s_p As Long, ByVal s_o As Long, ByVal s_u As Long, ByVal g_o As Long, ByVal g_u As Long) As Decimal
+    Friend Shared Function for_7(ByVal s_p As Long, ByVal s_o As Long, ByVal s_u As Long, ByVal g_o As Long, ByVal g_u As Long) As Decimal
         Dim n, n1, betta2 As Decimal
         n = s_p / s_u
         n1 = s_o / s_u

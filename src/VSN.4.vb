@@ -92,6 +92,94 @@ Partial Public Class VSN
 
     End Function
 
+    ''' <summary>
+    ''' Подготовка и проверка исходных данных. Every shown branch needs a flow and a duct, and its
+    ''' area ratio to A must lie in the limits set by vibor_formul: min_fp..max_fp for the
+    ''' pass-through B, min_fo..max_fo for the branches C and D. Only then are the shown
+    ''' calculate buttons enabled, and OUTTEXT8 lists the data the formulas will use.
+    ''' </summary>
+    Private Sub Podgot8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Podgot8.Click
+        If Test1() > 1 Then Exit Sub
+        clear_X_ABCD()
+
+        Dim s_u As Decimal = CDec(X_s_A.Text)
+        Dim oshibki As String = ""
+        Dim dannie As String = ""
+        For Each bukva As String In New String() {"A", "B", "C", "D"}
+            If Not Pole("X_G_" & bukva).Visible Then Continue For
+            Dim s_x As Decimal = CDec(Pole("X_s_" & bukva).Text)
+            If s_x <= 0 Or CDec(Pole("X_G_" & bukva).Text) <= 0 Then
+                oshibki += bukva & ": не задан расход или не подобран воздуховод" & vbCrLf
+            ElseIf bukva <> "A" And s_u > 0 Then
+                Dim f_min As Decimal = If(bukva = "B", min_fp, min_fo)
+                Dim f_max As Decimal = If(bukva = "B", max_fp, max_fo)
+                If s_x / s_u < f_min Or s_x / s_u > f_max Then
+                    oshibki += bukva & ": F" & bukva & "/FA = " & Decimal.Round(s_x / s_u, 2) & " вне пределов " & f_min & " - " & f_max & vbCrLf
+                End If
+            End If
+            dannie += bukva & ": G = " & Pole("X_G_" & bukva).Text & " м³/ч, " & Pole("X_Combo_" & bukva).Text & _
+                ", S = " & s_x & " мм², v = " & Pole("X_v_" & bukva).Text & " м/с, Pд = " & Pole("X_din_" & bukva).Text & " Па" & vbCrLf
+        Next
+
+        OUTTEXT8.Clear()
+        If oshibki <> "" Then
+            OUTTEXT8.AppendText("Исходные данные некорректны:" & vbCrLf & oshibki)
+            Exit Sub
+        End If
+        OUTTEXT8.AppendText(r_dann8 & "4) Исходные данные" & vbCrLf & dannie)
+        For Each knopka As Button In New Button() {X_ras_N_AB, X_ras_N_AC, X_ras_N_AD, X_ras_V_AB, X_ras_V_AC, X_ras_V_AD}
+            knopka.Enabled = knopka.Visible
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' КМС и потери одного ряда узла. Нагнетание A=>B uses f_na_pr and its branches f_na_ot;
+    ''' всасывание B=>A uses f_vs_pr and its branches f_vs_ot. A branch takes its own area and
+    ''' flow, and its loss is counted on its own dynamic pressure; the pass-through takes the
+    ''' branches C and D together (D holds 0 when it is not shown), and its loss is counted on
+    ''' the dynamic pressure of B.
+    ''' </summary>
+    Private Sub X_ras_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles X_ras_N_AB.Click, X_ras_N_AC.Click, X_ras_N_AD.Click, X_ras_V_AB.Click, X_ras_V_AC.Click, X_ras_V_AD.Click
+        Dim ryad As String = Mid(sender.Name, 7)
+        Dim bukva As String = ryad.Substring(3)
+        Dim nomer As Byte
+        Dim s_o, g_o As Long
+        If bukva = "B" Then
+            nomer = If(ryad.StartsWith("N"), f_na_pr, f_vs_pr)
+            s_o = CLng(X_s_C.Text) + CLng(X_s_D.Text)
+            g_o = CLng(X_G_C.Text) + CLng(X_G_D.Text)
+        Else
+            nomer = If(ryad.StartsWith("N"), f_na_ot, f_vs_ot)
+            s_o = CLng(Pole("X_s_" & bukva).Text)
+            g_o = CLng(Pole("X_G_" & bukva).Text)
+        End If
+
+        Dim s_p As Long = CLng(X_s_B.Text)
+        Dim s_u As Long = CLng(X_s_A.Text)
+        Dim g_u As Long = CLng(X_G_A.Text)
+        Dim kms As Decimal
+        Select Case nomer
+            Case 1
+                kms = RDiKo.for_1(s_p, s_o, s_u, g_o, g_u)
+            Case 3
+                kms = RDiKo.for_3(s_p, s_o, s_u, g_o, g_u)
+            Case 7
+                kms = RDiKo.for_7(s_p, s_o, s_u, g_o, g_u)
+            Case 9
+                kms = for_9(s_p, s_o, s_u, g_o, g_u)
+            Case 10
+                kms = for_10(s_p, s_o, s_u, g_o, g_u)
+            Case Else
+                Pole("X_kms_" & ryad).Text = "0"
+                Pole("X_mes_" & ryad).Text = "0"
+                OUTTEXT8.AppendText("Формула № " & nomer & " в программе отсутствует, КМС не рассчитан" & vbCrLf)
+                Exit Sub
+        End Select
+
+        Pole("X_kms_" & ryad).Text = kms
+        Pole("X_mes_" & ryad).Text = Math.Round(CDbl(kms * CDec(Pole("X_din_" & bukva).Text)), 1)
+    End Sub
+
 #End Region
 
 #Region "Изменения в интерфейсе"
@@ -226,9 +314,13 @@ Partial Public Class VSN
         For Each imya As String In New String() {"X_" & bukva & bukva, "X_G_", "X_Combo_", "X_podb_", "X_s_", "X_v_", "X_din_", _
                                                  "XN_", "XN_S", "XV_", "XV_S", _
                                                  "X_ras_N_A", "X_kms_N_A", "X_mes_N_A", "X_ras_V_A", "X_kms_V_A", "X_mes_V_A"}
-            Controls.Find(imya & bukva, True)(0).Visible = vid
+            Pole(imya & bukva).Visible = vid
         Next
     End Sub
+
+    Private Function Pole(ByVal imya As String) As Control
+        Return Controls.Find(imya, True)(0)
+    End Function
 
     Private Sub Me_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Starting()
