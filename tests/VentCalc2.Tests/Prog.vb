@@ -30,4 +30,26 @@ Friend Module Prog
         Return root.Controls.Find(name, True).Single()
     End Function
 
+    ''' <summary>Types each value of the name/value pairs into the box of that name.</summary>
+    Sub Vvod(ByVal root As Control, ByVal ParamArray pary() As String)
+        For i = 0 To pary.Length - 1 Step 2
+            Ctl(root, pary(i)).Text = pary(i + 1)
+        Next
+    End Sub
+
+    ''' <summary>Clicks a control: a button as the user can (not while disabled), a picture label through its Click.</summary>
+    Sub Klik(ByVal root As Control, ByVal name As String)
+        Dim c = Ctl(root, name)
+        If TypeOf c Is Button Then
+            DirectCast(c, Button).PerformClick()
+        Else
+            c.GetType().GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+        End If
+    End Sub
+
+    ''' <summary>The texts of the named boxes joined with "|", to compare several results at once.</summary>
+    Function Tekst(ByVal root As Control, ByVal ParamArray imena() As String) As String
+        Return String.Join("|", imena.Select(Function(n) Ctl(root, n).Text))
+    End Function
+
 End Module
