@@ -1,0 +1,42 @@
+Public Class RDiKoTests
+
+    ''' <summary>Section A sized at 4 м/с, the smaller section B at vmax_b, then Расчет.</summary>
+    Private Function Perehod(ByVal okno As VC2, ByVal pryamougolny As Boolean, ByVal vmax_b As String) As RDiKo
+        Dim m = DirectCast(Modul(okno, "2"), RDiKo)
+        If pryamougolny Then Klik(m, "LPK")
+        Vvod(m, "g", "1000", "vmax_a", "4", "vmax_b", vmax_b, "t", "20", "onum", "0")
+        Klik(m, "podbor_a")
+        Klik(m, "podbor_b")
+        Klik(m, "raschet")
+        Return m
+    End Function
+
+    <Fact>
+    Sub Round_confuser_and_diffuser_use_formulas_3_and_1()
+        Using okno = Start()
+            Dim m = Perehod(okno, False, "6")
+            ' A: Ø 315, 77931 мм²; B: Ø 250, 49087 мм², Pд 19,73; n = 0,63.
+            Assert.Equal("77931|49087|19,73", Tekst(m, "s_a", "s_b", "z_b"))
+            Assert.Equal("0,29|5,7|0,17|3,4", Tekst(m, "kms_dk_k", "mes_dk_k", "kms_dk_d", "mes_dk_d"))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Rectangular_diffuser_uses_formula_7()
+        Using okno = Start()
+            Dim m = Perehod(okno, True, "6")
+            ' A: 125 x 560, 70000 мм²; B: 100 x 500, 50000 мм², Pд 19,04; n = 0,71.
+            Assert.Equal("70000|50000|19,04", Tekst(m, "s_a", "s_b", "z_b"))
+            Assert.Equal("0,27|5,1|0,26|5", Tekst(m, "kms_dk_k", "mes_dk_k", "kms_dk_d", "mes_dk_d"))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Section_B_not_smaller_than_A_resets_the_results()
+        Using okno = Start()
+            Dim m = Perehod(okno, False, "4")
+            Assert.Equal("0|0|0|0|0|0", Tekst(m, "s_a", "s_b", "kms_dk_k", "mes_dk_k", "kms_dk_d", "mes_dk_d"))
+        End Using
+    End Sub
+
+End Class
