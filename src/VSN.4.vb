@@ -95,7 +95,8 @@ Partial Public Class VSN
     ''' <summary>
     ''' Подготовка и проверка исходных данных. Every shown branch needs a flow and a duct, and its
     ''' area ratio to A must lie in the limits set by vibor_formul: min_fp..max_fp for the
-    ''' pass-through B, min_fo..max_fo for the branches C and D. Only then are the shown
+    ''' pass-through B, min_fo..max_fo for the branches C and D, and the flows of B, C and D
+    ''' must add up to the flow of A. Only then are the shown
     ''' calculate buttons enabled, and OUTTEXT8 lists the data the formulas will use.
     ''' </summary>
     Private Sub Podgot8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Podgot8.Click
@@ -120,6 +121,10 @@ Partial Public Class VSN
             dannie += bukva & ": G = " & Pole("X_G_" & bukva).Text & " м³/ч, " & Pole("X_Combo_" & bukva).Text & _
                 ", S = " & s_x & " мм², v = " & Pole("X_v_" & bukva).Text & " м/с, Pд = " & Pole("X_din_" & bukva).Text & " Па" & vbCrLf
         Next
+        Dim g_vetvei As Decimal = CDec(X_G_B.Text) + CDec(X_G_C.Text) + CDec(X_G_D.Text)
+        If g_vetvei <> CDec(X_G_A.Text) Then
+            oshibki += "Сумма расходов ветвей " & g_vetvei & " м³/ч не равна G A = " & X_G_A.Text & " м³/ч" & vbCrLf
+        End If
 
         OUTTEXT8.Clear()
         If oshibki <> "" Then

@@ -35,7 +35,7 @@ Public Class VSNTests
     End Sub
 
     <Fact>
-    Sub Check_refuses_an_unsized_branch_and_an_area_ratio_out_of_limits()
+    Sub Check_refuses_an_unsized_branch_an_area_ratio_out_of_limits_and_flows_that_do_not_add_up()
         Using okno = Start()
             Dim vsn = Uzel(okno, "B8", {"2000", "1500", "0"})
             vsn.Podgot8.PerformClick()
@@ -47,13 +47,18 @@ Public Class VSNTests
             vsn.Podgot8.PerformClick()
             Assert.Contains("B: FB/FA = 0,25 вне пределов 0,5 - 1", vsn.OUTTEXT8.Text)
             Assert.False(vsn.X_ras_N_AB.Enabled)
+
+            vsn = Uzel(okno, "B8", {"2000", "1500", "600"})
+            vsn.Podgot8.PerformClick()
+            Assert.Equal("Исходные данные некорректны:" & vbCrLf & "Сумма расходов ветвей 2100 м³/ч не равна G A = 2000 м³/ч" & vbCrLf, vsn.OUTTEXT8.Text)
+            Assert.False(vsn.X_ras_N_AB.Enabled)
         End Using
     End Sub
 
     <Fact>
     Sub Round_layout_without_pass_through_reports_the_missing_branch_formula()
         Using okno = Start()
-            Dim vsn = Uzel(okno, "B2", {"2000", "0", "500", "500"})
+            Dim vsn = Uzel(okno, "B2", {"2000", "0", "1000", "1000"})
             Assert.False(vsn.X_G_B.Visible)
             Assert.True(vsn.X_G_D.Visible)
             vsn.Podgot8.PerformClick()
