@@ -166,7 +166,7 @@ Public Class VC2
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub Y_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
-        ActiveForm.WindowState = FormWindowState.Minimized
+        Me.WindowState = FormWindowState.Minimized
     End Sub
 
 

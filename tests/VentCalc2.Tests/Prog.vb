@@ -39,7 +39,10 @@ Friend Module Prog
 
     ''' <summary>Clicks a control: a button as the user can (not while disabled), a picture label through its Click.</summary>
     Sub Klik(ByVal root As Control, ByVal name As String)
-        Dim c = Ctl(root, name)
+        Klik(Ctl(root, name))
+    End Sub
+
+    Sub Klik(ByVal c As Control)
         If TypeOf c Is Button Then
             DirectCast(c, Button).PerformClick()
         Else

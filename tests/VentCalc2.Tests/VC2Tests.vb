@@ -1,7 +1,7 @@
 Public Class VC2Tests
 
     <Fact>
-    Sub Starts_on_the_start_tab_and_each_button_shows_exactly_its_module()
+    Sub Starts_on_the_start_tab_each_button_shows_exactly_its_module_and_minimise_works()
         Using okno = Start()
             Assert.True(okno.licenziya.Visible)
             Assert.Equal(1, okno.licenziya.SelectedIndex)
@@ -13,6 +13,7 @@ Public Class VC2Tests
                 Assert.IsType(para.Value, Modul(okno, para.Key))
                 Assert.False(okno.licenziya.Visible)
             Next
+            Klik(okno.Label3)
         End Using
     End Sub
 
