@@ -310,11 +310,11 @@ Public Class RDiKo
         inputM2 = input2
         If (inputM2 < 0.01) Then
             inputM2 = 0.01
-            vmax_a.Text = inputM2
+            vmax_b.Text = inputM2
         End If
         If (inputM2 > 15) Then
             inputM2 = 15
-            vmax_a.Text = inputM2
+            vmax_b.Text = inputM2
         End If
         min1 = input1
         ' The flow ceiling comes from vdhvd for the clamped velocity limit, so it is read after

@@ -39,4 +39,15 @@ Public Class RDiKoTests
         End Using
     End Sub
 
+    <Fact>
+    Sub Speed_limit_of_B_out_of_range_is_clamped_in_B_and_leaves_A_alone()
+        Using okno = Start()
+            Dim m = DirectCast(Modul(okno, "2"), RDiKo)
+            Vvod(m, "g", "1500", "vmax_a", "3", "vmax_b", "20", "t", "15", "onum", "100")
+            Klik(m, "podbor_a")
+            ' 1500 м³/ч at 3 м/с needs Ø 450.
+            Assert.Equal("3|15|159043", Tekst(m, "vmax_a", "vmax_b", "s_a"))
+        End Using
+    End Sub
+
 End Class
