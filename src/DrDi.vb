@@ -246,7 +246,7 @@ Public Class DrDi
         Try
             v = Convert.ToSingle(CDec(vmax_a.Text))
         Catch
-            vmax_a.Text.Replace(",", ".")
+            vmax_a.Text = vmax_a.Text.Replace(",", ".")
             v = Val(vmax_a.Text)
             vmax_a.Text = v
         End Try
@@ -255,7 +255,7 @@ Public Class DrDi
         Try
             t = Convert.ToSingle(CDec(Me.t.Text))
         Catch
-            Me.t.Text.Replace(",", ".")
+            Me.t.Text = Me.t.Text.Replace(",", ".")
             t = Val(Me.t.Text)
             Me.t.Text = t
         End Try
@@ -323,7 +323,7 @@ Public Class DrDi
         Try
             d = Convert.ToSingle(CDec(data_drd.Text))
         Catch
-            data_drd.Text.Replace(",", ".")
+            data_drd.Text = data_drd.Text.Replace(",", ".")
             d = Val(data_drd.Text)
             data_drd.Text = d
         End Try

@@ -704,8 +704,11 @@ Public Class DrKl
                     Exit Sub
                 End If
             Next
-            ' Reached only when even 90° stays below the requested pressure. The result boxes are
-            ' then left as they were.
+            ' Reached only when even 90° stays below the requested pressure. No angle answers it,
+            ' so the earlier results are reset.
+            alfa_drkl.Text = "0"
+            kms_drkl.Text = "0"
+            mes_drkl.Text = "0"
             Exit Sub
         End If
     End Sub
@@ -739,7 +742,7 @@ Public Class DrKl
         Try
             outfMaxV = Convert.ToSingle(CDec(vmax_a.Text))
         Catch
-            vmax_a.Text.Replace(",", ".")
+            vmax_a.Text = vmax_a.Text.Replace(",", ".")
             outfMaxV = Val(vmax_a.Text)
             vmax_a.Text = outfMaxV
         End Try
@@ -747,7 +750,7 @@ Public Class DrKl
         Try
             outfTemp = Convert.ToSingle(CDec(t.Text))
         Catch
-            t.Text.Replace(",", ".")
+            t.Text = t.Text.Replace(",", ".")
             outfTemp = Val(t.Text)
             t.Text = outfTemp
         End Try
@@ -790,7 +793,7 @@ Public Class DrKl
         Try
             outfTemp = Convert.ToSingle(CDec(data_drkl.Text))
         Catch
-            data_drkl.Text.Replace(",", ".")
+            data_drkl.Text = data_drkl.Text.Replace(",", ".")
             outfTemp = Val(data_drkl.Text)
             data_drkl.Text = outfTemp
         End Try

@@ -125,7 +125,7 @@ Public Class Logic
         g_vsas.Text = tm2
         g_vibr.Text = tm1
     End Sub
-    Private Sub podogrev_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged, podogrev.CheckedChanged
+    Private Sub podogrev_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles podogrev.CheckedChanged
         startingTip()
     End Sub
     Private Sub krugL_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles krugL.CheckedChanged
@@ -149,11 +149,11 @@ Public Class Logic
 
         Dim tv As Single
         Try : tv = Convert.ToSingle(CDec(t.Text))
-        Catch : t.Text.Replace(",", ".") : tv = Val(t.Text) : t.Text = tv : End Try
+        Catch : t.Text = t.Text.Replace(",", ".") : tv = Val(t.Text) : t.Text = tv : End Try
 
         Dim t2v As Single
         Try : t2v = Convert.ToSingle(CDec(t2.Text))
-        Catch : t2.Text.Replace(",", ".") : t2v = Val(t2.Text) : t2.Text = t2v : End Try
+        Catch : t2.Text = t2.Text.Replace(",", ".") : t2v = Val(t2.Text) : t2.Text = t2v : End Try
 
         Dim g_vsasv As Integer
         Try : g_vsasv = Convert.ToInt32(CDec(g_vsas.Text))   'Конвертируем в целочисленное значение
@@ -165,11 +165,11 @@ Public Class Logic
 
         Dim Hv As Single
         Try : Hv = Convert.ToSingle(CDec(H.Text))
-        Catch : H.Text.Replace(",", ".") : Hv = Val(H.Text) : H.Text = Hv : End Try
+        Catch : H.Text = H.Text.Replace(",", ".") : Hv = Val(H.Text) : H.Text = Hv : End Try
 
         Dim Lv As Single
         Try : Lv = Convert.ToSingle(CDec(L.Text))
-        Catch : L.Text.Replace(",", ".") : Lv = Val(L.Text) : L.Text = Lv : End Try
+        Catch : L.Text = L.Text.Replace(",", ".") : Lv = Val(L.Text) : L.Text = Lv : End Try
 
         Dim koHv As Integer
         Try : koHv = Convert.ToInt32(CDec(koH.Text))   'Конвертируем в целочисленное значение
@@ -189,11 +189,11 @@ Public Class Logic
 
         Dim vmaxLv As Single
         Try : vmaxLv = Convert.ToSingle(CDec(vmaxL.Text))
-        Catch : vmaxL.Text.Replace(",", ".") : vmaxLv = Val(vmaxL.Text) : vmaxL.Text = vmaxLv : End Try
+        Catch : vmaxL.Text = vmaxL.Text.Replace(",", ".") : vmaxLv = Val(vmaxL.Text) : vmaxL.Text = vmaxLv : End Try
 
         Dim vglH As Single
         Try : vglH = Convert.ToSingle(CDec(ComboBox2.Text))
-        Catch : ComboBox2.Text.Replace(",", ".") : vglH = Val(ComboBox2.Text) : ComboBox2.Text = vglH : End Try
+        Catch : ComboBox2.Text = ComboBox2.Text.Replace(",", ".") : vglH = Val(ComboBox2.Text) : ComboBox2.Text = vglH : End Try
         Try
             'ПРОВЕРКА ДАННЫХ СКОРОСТИ
             Dim vmax As Single = vmaxLv
@@ -214,9 +214,9 @@ Public Class Logic
 
             'проверка Hv L
             Dim Hp As Single = Hv     'проверяем длины H и L
-            If Hp < 0 Then Hp = 0 : H.Text = Hp Else If Hp > 300 Then Hp = 100 : H.Text = Hp
+            If Hp < 0 Then Hp = 0 : H.Text = Hp Else If Hp > 300 Then Hp = 300 : H.Text = Hp
             Dim Lp As Single = Lv
-            If Lp < 0 Then Lp = 0 : L.Text = Lp Else If Lp > 300 Then Lp = 100 : L.Text = Lp
+            If Lp < 0 Then Lp = 0 : L.Text = Lp Else If Lp > 300 Then Lp = 300 : L.Text = Lp
 
             'проверяем температуры
             Dim t2p As Single = t2v
@@ -305,14 +305,14 @@ Public Class Logic
                     kpsTROK_mag = Convert.ToInt16(CDec(kpH.Text))
                     L_mag = CDec(H.Text)
                     If krugH.Checked = True Then form_mag = 0 Else form_mag = 1
-                    sher_mag = ComboBox2.SelectedItem
+                    sher_mag = vglHp
                     m_v_m = "Вертикальная часть магистрали сети воздуховодов "
                 Case 2 '"Вертикальная разводка"
                     kotvl_vetv = Convert.ToInt16(CDec(koH.Text))
                     kpsTROK_vetv = Convert.ToInt16(CDec(kpH.Text))
                     L_vetv = CDec(H.Text)
                     If krugH.Checked = True Then form_vetv = 0 Else form_vetv = 1
-                    sherval = ComboBox2.SelectedItem
+                    sherval = vglHp
                     ina = "Вертикальная часть магистрали сети воздуховодов "
                     kotvl_mag = Convert.ToInt16(CDec(koL.Text))
                     kpsTROK_mag = Convert.ToInt16(CDec(kpL.Text))
@@ -370,15 +370,16 @@ Public Class Logic
                  "Требуется добавить ответвления или убрать галочку с ``поэтажной/пропорциональной разводки``") : Exit Sub
                 g_ap = gout / (kotvl_mag + 1)
                 If kotvl_vetv > 0 Then g_vm = (g_ap - gvn) / kotvl_vetv Else g_vm = 0
-                If g_ap < gvn + kotvl_vetv * g_vm Then _
+                If Math.Round(g_ap, 10) < Math.Round(gvn + kotvl_vetv * g_vm, 10) Then _
                 ErrMes("ОШИБКА: Слишком маленький расход воздуха на наружном участке!" & vbCrLf &
                  "Требуется изменить исходные данные.") : Exit Sub
                 If kotvl_vetv > 0 And g_vm < 25 Then _
                ErrMes("ОШИБКА: Слишком маленький расход воздуха на каждое ответвление!" & vbCrLf &
                 "Требуется изменить исходные данные.") : Exit Sub
-                ' This is an exact Decimal equality. The flow at the start of the distributing
-                ' section must equal what the main keeps after its own branches.
-                If gvn + g_vm * kotvl_vetv <> gout - g_ap * kotvl_mag Then _
+                ' Both sides are compared to 10 decimals, as the Decimal divisions above round off in
+                ' the last digit. The flow at the start of the distributing section must equal what
+                ' the main keeps after its own branches.
+                If Math.Round(gvn + g_vm * kotvl_vetv, 10) <> Math.Round(gout - g_ap * kotvl_mag, 10) Then _
                 ErrMes("ОШИБКА: В начале разводящей магистрали расход воздуха не соответствует расходу ответвления коллективного воздуховода." & _
                 " Причина либо в недостатке/избытке общего расхода воздуха, либо в количестве ответвлений на коллективном/разводящем воздуховоде." & vbCrLf &
                 "Требуется изменить исходные данные.") : Exit Sub

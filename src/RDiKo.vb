@@ -251,7 +251,7 @@ Public Class RDiKo
     End Sub
 
     ''' <summary>
-    ''' Parses and clamps the shared inputs in place: velocity limit 0.01–15, flow 0–max_g,
+    ''' Parses and clamps the shared inputs in place: velocity limits 0.01–15, flow 0–max_g,
     ''' temperature −120–120, altitude 0–5000. Returns 2 when max_g is 0, otherwise 1 if ComboBox1
     ''' has no selection, otherwise 0. Callers stop only on values above 1.
     ''' </summary>
@@ -262,7 +262,7 @@ Public Class RDiKo
         Dim input4 As Integer
         '--------------------------------------------------
         Dim min1 As Integer
-        Dim inputM2, minsm As Single
+        Dim inputM1, inputM2, minsm As Single
         Dim min4 As Integer
         '--------------------------------------------------
         Dim Result_Test As Byte = 2
@@ -278,15 +278,24 @@ Public Class RDiKo
         Try
             input2 = CDec(vmax_a.Text)
         Catch ex As Exception
-            vmax_a.Text.Replace(",", ".")
+            vmax_a.Text = vmax_a.Text.Replace(",", ".")
             input2 = Val(vmax_a.Text)
             vmax_a.Text = input2
         End Try
+        inputM1 = input2
+        If (inputM1 < 0.01) Then
+            inputM1 = 0.01
+            vmax_a.Text = inputM1
+        End If
+        If (inputM1 > 15) Then
+            inputM1 = 15
+            vmax_a.Text = inputM1
+        End If
 
         Try
             input2 = CDec(vmax_b.Text)
         Catch ex As Exception
-            vmax_b.Text.Replace(",", ".")
+            vmax_b.Text = vmax_b.Text.Replace(",", ".")
             input2 = Val(vmax_b.Text)
             vmax_b.Text = input2
         End Try
@@ -294,7 +303,7 @@ Public Class RDiKo
         Try
             input3 = CDec(t.Text)
         Catch ex As Exception
-            t.Text.Replace(",", ".")
+            t.Text = t.Text.Replace(",", ".")
             input3 = Val(t.Text)
             t.Text = input3
         End Try
@@ -317,9 +326,9 @@ Public Class RDiKo
             vmax_b.Text = inputM2
         End If
         min1 = input1
-        ' The flow ceiling comes from vdhvd for the clamped velocity limit, so it is read after
-        ' that clamp.
-        Dim max_g As Single = vdhvd.maxmax_g(inputM2)
+        ' The flow ceiling comes from vdhvd for the lower of the clamped velocity limits, as the
+        ' flow passes both sections, so it is read after those clamps.
+        Dim max_g As Single = vdhvd.maxmax_g(Math.Min(inputM1, inputM2))
         If (min1 < 0) Then
             min1 = 0
             g.Text = min1

@@ -172,7 +172,7 @@ Public Class RVV
         Try
             vmax = Convert.ToSingle(CDec(Me.vmax.Text))
         Catch
-            Me.vmax.Text.Replace(",", ".")
+            Me.vmax.Text = Me.vmax.Text.Replace(",", ".")
             vmax = Val(Me.vmax.Text)
             Me.vmax.Text = CStr(vmax)
         End Try
@@ -180,7 +180,7 @@ Public Class RVV
         Try
             t = Convert.ToSingle(CDec(Me.t.Text))
         Catch
-            Me.t.Text.Replace(",", ".")
+            Me.t.Text = Me.t.Text.Replace(",", ".")
             t = Val(Me.t.Text)
             Me.t.Text = CStr(t)
         End Try
@@ -195,7 +195,7 @@ Public Class RVV
         Try
             kst = Convert.ToSingle(CDec(Me.ComboBox2.Text))
         Catch
-            Me.ComboBox2.Text.Replace(",", ".")
+            Me.ComboBox2.Text = Me.ComboBox2.Text.Replace(",", ".")
             kst = Val(Me.ComboBox2.Text)
             Me.ComboBox2.Text = CStr(kst)
         End Try
@@ -227,7 +227,7 @@ Public Class RVV
         Try
             sumr = Convert.ToSingle(CDec(Me.sum.Text))
         Catch
-            Me.sum.Text.Replace(",", ".")
+            Me.sum.Text = Me.sum.Text.Replace(",", ".")
             sumr = Val(Me.sum.Text)
             Me.sum.Text = CStr(sumr)
         End Try
@@ -239,7 +239,7 @@ Public Class RVV
         Try
             Lr = Convert.ToSingle(CDec(Me.L.Text))
         Catch
-            Me.L.Text.Replace(",", ".")
+            Me.L.Text = Me.L.Text.Replace(",", ".")
             Lr = Val(Me.L.Text)
             Me.L.Text = CStr(Lr)
         End Try

@@ -265,14 +265,14 @@ Public Class ReSe
         Try
             c = CDec(vmax_a.Text)
         Catch
-            vmax_a.Text.Replace(",", ".")
+            vmax_a.Text = vmax_a.Text.Replace(",", ".")
             c = Val(vmax_a.Text)
             vmax_a.Text = c
         End Try
         Try
             d = CDec(t.Text)
         Catch
-            t.Text.Replace(",", ".")
+            t.Text = t.Text.Replace(",", ".")
             d = Val(t.Text)
             t.Text = d
         End Try
@@ -314,7 +314,7 @@ Public Class ReSe
         Try
             c = CDec(fnaf_Resh.Text)
         Catch
-            fnaf_Resh.Text.Replace(",", ".")
+            fnaf_Resh.Text = fnaf_Resh.Text.Replace(",", ".")
             c = Val(fnaf_Resh.Text)
             fnaf_Resh.Text = c
         End Try

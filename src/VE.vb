@@ -138,21 +138,21 @@ Public Class VE
         Try
             vmaxtest = CSng(CDec(vmax.Text))
         Catch
-            vmax.Text.Replace(",", ".")
+            vmax.Text = vmax.Text.Replace(",", ".")
             vmaxtest = Val(vmax.Text)
             vmax.Text = vmaxtest
         End Try
         Try
             ttest = CSng(CDec(t.Text))
         Catch
-            t.Text.Replace(",", ".")
+            t.Text = t.Text.Replace(",", ".")
             ttest = Val(t.Text)
             t.Text = ttest
         End Try
         Try
             t2test = CSng(CDec(t2.Text))
         Catch
-            t2.Text.Replace(",", ".")
+            t2.Text = t2.Text.Replace(",", ".")
             t2test = Val(t2.Text)
             t2.Text = t2test
         End Try
@@ -165,7 +165,7 @@ Public Class VE
         Try
             select1test = CSng(CDec(ComboBox2.Text))
         Catch
-            ComboBox2.Text.Replace(",", ".")
+            ComboBox2.Text = ComboBox2.Text.Replace(",", ".")
             select1test = Val(ComboBox2.Text)
             ComboBox2.Text = select1test
         End Try

@@ -377,7 +377,7 @@ Partial Public Class VSN
         End If
     End Sub
 
-    Private Sub Decimaler(ByVal sender As Object, ByVal e As System.EventArgs) Handles X_G_A.Leave, X_G_B.Leave, X_G_C.Leave, X_vmax.Leave, X_t.Leave, onum.Leave
+    Private Sub Decimaler(ByVal sender As Object, ByVal e As System.EventArgs) Handles X_G_A.Leave, X_G_B.Leave, X_G_C.Leave, X_G_D.Leave, X_vmax.Leave, X_t.Leave, onum.Leave
 
         Try
 
@@ -442,7 +442,7 @@ Partial Public Class VSN
         Try
             v_val = CSng(CDec(X_vmax.Text))
         Catch ex As Exception
-            X_vmax.Text.Replace(",", ".")
+            X_vmax.Text = X_vmax.Text.Replace(",", ".")
             v_val = CSng(Val(X_vmax.Text))
             X_vmax.Text = CStr(v_val)
         End Try
@@ -450,7 +450,7 @@ Partial Public Class VSN
         Try
             t_val = CSng(CDec(X_t.Text))
         Catch ex As Exception
-            X_t.Text.Replace(",", ".")
+            X_t.Text = X_t.Text.Replace(",", ".")
             t_val = CSng(Val(X_t.Text))
             X_t.Text = CStr(t_val)
         End Try

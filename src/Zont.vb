@@ -497,7 +497,8 @@ Public Class Zont
             ' whole Pa. For example, 10 Pa × 1.31 = 13.1, which shows as 13.
             mes.Text = Decimal.Round(CDec(z_a.Text) * kms, 0)
         Else
-            clear_vv()
+            h.Text = "0"
+            mes.Text = "0"
             Me.kms.Text = "-нет-"
         End If
     End Sub

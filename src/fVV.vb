@@ -479,14 +479,14 @@ Public Class FVV
         Try
             IN_MaxV = CSng(CDec(vmax.Text))
         Catch
-            S_TEST = vmax.Text : S_TEST.Replace(",", ".") : IN_MaxV = CDbl(Val(vmax.Text))
+            S_TEST = vmax.Text : S_TEST = S_TEST.Replace(",", ".") : IN_MaxV = CDbl(Val(S_TEST))
             vmax.Text = CStr(IN_MaxV)
         End Try
 
         Try
             IN_T = CSng(CDec(t.Text))
         Catch
-            S_TEST = t.Text : S_TEST.Replace(",", ".") : IN_T = CDbl(Val(t.Text))
+            S_TEST = t.Text : S_TEST = S_TEST.Replace(",", ".") : IN_T = CDbl(Val(S_TEST))
             t.Text = CStr(IN_T)
         End Try
 
@@ -500,7 +500,7 @@ Public Class FVV
         Try
             IN_kSh = CSng(CDec(ComboBox2.Text))
         Catch
-            S_TEST = ComboBox2.Text : S_TEST.Replace(",", ".") : IN_kSh = CDbl(Val(ComboBox2.Text))
+            S_TEST = ComboBox2.Text : S_TEST = S_TEST.Replace(",", ".") : IN_kSh = CDbl(Val(S_TEST))
             ComboBox2.Text = CStr(IN_kSh)
         End Try
 
@@ -595,6 +595,8 @@ Public Class FVV
                                 End If
                             End If
                         Next
+                        ' No duct with that side is large enough, so the search is run again for either side.
+                        If OUT_index = -1 And Find_sidea <> 0 Then Find_sidea = 0 : Calculate(mode) : Exit Sub
 
                     Case 2
                         Dim nach, kon As Short
@@ -968,9 +970,9 @@ Public Class FVV
             Tips_DT.Rows.Add(rowin1)
 
             Tips_DT.AcceptChanges()
-            ' A new size below 630 is sorted before 630 and shifts its index by one, so Ods moves
-            ' with it.
-            If CDbl(nestandart.Text) < 630 Then Set_DT.Rows.Find("Ods")("Значение") = Set_DT.Rows.Find("Ods")("Значение") + 1
+            ' A new size below the limit size is sorted before it and shifts its index by one, so
+            ' Ods moves with it.
+            If CDbl(nestandart.Text) < Tips_DT.Rows(Set_DT.Rows.Find("Ods")("Значение"))("Тип") Then Set_DT.Rows.Find("Ods")("Значение") = Set_DT.Rows.Find("Ods")("Значение") + 1
 
             ' Rebuilding Vozd_DT sets every u_2 back to True, so the used/not-used choices are
             ' lost.
@@ -981,6 +983,11 @@ Public Class FVV
             Sozdanie_perechnya_rezreshennih()
 
             Zapolnenie_li_box_rezreshennih()
+
+            ' The search arrays and the size list follow the new row layout.
+            poisk_init()
+
+            TestFindTips()
 
         End If
 

@@ -31,4 +31,17 @@ Public Class FVVTests
         End Using
     End Sub
 
+    <Fact>
+    Sub Added_size_is_found_by_the_next_sizing_before_saving()
+        Using okno = Start()
+            Dim spisok = DirectCast(Modul(okno, "0"), FVV)
+            Vvod(spisok, "nestandart", "300")
+            spisok.add_nest.PerformClick()
+            Vvod(spisok, "g", "1200", "vmax", "4", "t", "20", "onum", "0")
+            spisok.podbor.PerformClick()
+            ' 1200 м³/ч at 4 м/с needs 83333 мм²: Ø 315 is too small, Ø 355 the first that fits.
+            Assert.Equal("   Ø 355|98980", spisok.ComboBox1.Text & "|" & Tekst(spisok, "s"))
+        End Using
+    End Sub
+
 End Class

@@ -50,4 +50,33 @@ Public Class LogicTests
         End Using
     End Sub
 
+    <Fact>
+    Sub Proportional_split_that_does_not_divide_evenly_passes_the_balance_checks()
+        Using okno = Start()
+            Dim m = DirectCast(Modul(okno, "12"), Logic)
+            m.stype.SelectedIndex = 1
+            m.poetag.Checked = True
+            ' 1000 м³/ч over 2 main branches: 333,33… each, 66,66… to each of 2 distributing branches.
+            Vvod(m, "g_vsas", "1000", "koH", "2", "H", "6", "koL", "2", "L", "6")
+            Klik(m, "raschet")
+            Assert.Equal("68,5", Ctl(m, "sums").Text)
+            ' 650 м³/ч over 1 main branch: 325 each, 101,66… to each of 3 distributing branches from 20.
+            Vvod(m, "g_vsas", "650", "g_vibr", "20", "koH", "1", "koL", "3")
+            Klik(m, "raschet")
+            Assert.Equal("34,4", Ctl(m, "sums").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Typed_riser_roughness_is_used_and_the_clipboard_option_keeps_the_layout()
+        Using okno = Start()
+            ' "1,0" is no item of the list, and counts as its 1 мм: 95,4 as with 1 picked (88,1 at 0,1 мм).
+            Dim m = Raschet(okno, False, 2, "koH", "4", "H", "12", "kpH", "2", "L", "5", "ComboBox2", "1,0")
+            Assert.Equal("95,4", Ctl(m, "sums").Text)
+            m.CheckBox1.Checked = False
+            Assert.Equal(2, m.stype.SelectedIndex)
+            Assert.Equal("12|1,0", Tekst(m, "H", "ComboBox2"))
+        End Using
+    End Sub
+
 End Class

@@ -50,4 +50,19 @@ Public Class RDiKoTests
         End Using
     End Sub
 
+    <Fact>
+    Sub Speed_limit_of_A_is_clamped_and_the_slower_section_caps_the_flow()
+        Using okno = Start()
+            Dim m = DirectCast(Modul(okno, "2"), RDiKo)
+            Vvod(m, "g", "5000", "vmax_a", "20", "vmax_b", "1", "t", "20", "onum", "0")
+            Klik(m, "podbor_b")
+            ' B at 1 м/с carries 2827 м³/ч in Ø 1000.
+            Assert.Equal("15|1|2827|785398", Tekst(m, "vmax_a", "vmax_b", "g", "s_b"))
+            Vvod(m, "g", "5000", "vmax_a", "1", "vmax_b", "4")
+            Klik(m, "podbor_b")
+            ' Now A is the slower one: the same 2827 м³/ч, B at 4 м/с takes Ø 500.
+            Assert.Equal("1|4|2827|196350", Tekst(m, "vmax_a", "vmax_b", "g", "s_b"))
+        End Using
+    End Sub
+
 End Class

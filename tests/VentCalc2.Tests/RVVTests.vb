@@ -62,4 +62,21 @@ Public Class RVVTests
         End Using
     End Sub
 
+    <Fact>
+    Sub Comma_decimals_that_the_culture_rejects_keep_their_fraction()
+        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-CH")
+        Try
+            Using okno = Start()
+                Dim m = Vozduhovod(okno)
+                Vvod(m, "vmax", "2,5", "sum", "1,5", "L", "2,5")
+                Klik(m, "podbor")
+                ' 1000 м³/ч at 2,5 м/с needs 111111 мм².
+                Assert.Equal("2.5|1.5|2.5|111111|4.9", Tekst(m, "vmax", "sum", "L", "srasch", "final"))
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = kultura
+        End Try
+    End Sub
+
 End Class

@@ -69,4 +69,13 @@ Public Class VSNTests
         End Using
     End Sub
 
+    <Fact>
+    Sub Branch_larger_than_any_duct_of_the_side_of_A_takes_another_side()
+        Using okno = Start()
+            Dim vsn = Uzel(okno, "B8", {"2000", "2500"})
+            ' A is 160 x 900; 2500 м³/ч needs 173611 мм², more than 160 x 1000, so B is 180 x 1000.
+            Assert.Equal("144000|180000", Tekst(vsn, "X_s_A", "X_s_B"))
+        End Using
+    End Sub
+
 End Class
