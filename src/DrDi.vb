@@ -103,7 +103,7 @@ Public Class DrDi
         Try
             sender.text = CType(sender.text, Decimal)
         Catch ex As Exception
-            sender.text = CDec(Val(sender.text))
+            sender.text = CDec(Val(sender.text.Replace(",", ".")))
         End Try
     End Sub
     Private Sub PrObr()

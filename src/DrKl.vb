@@ -623,10 +623,10 @@ Public Class DrKl
     Private Sub Decimaler(ByVal sender As Object, ByVal e As System.EventArgs) Handles g.Leave, vmax_a.Leave, onum.Leave, t.Leave, data_drkl.Leave
         Try
             ' Text that CDec rejects keeps only the leading number Val reads. Val accepts only "."
-            ' as the decimal sign, so "abc" becomes 0.
+            ' as the decimal sign, so a comma is swapped for it, and "abc" becomes 0.
             sender.text = CDec(sender.text)
         Catch ex As Exception
-            sender.text = CDec(Val(sender.text))
+            sender.text = CDec(Val(sender.text.Replace(",", ".")))
         End Try
     End Sub
 

@@ -740,7 +740,7 @@ Public Class Logic
     Private Sub Decimaler(ByVal sender As Object, ByVal e As System.EventArgs) Handles t.Leave, vmaxL.Leave, t2.Leave, onum.Leave, g_vibr.Leave, g_vsas.Leave, L.Leave, H.Leave, koH.Leave, kpH.Leave, koL.Leave, kpL.Leave, ComboBox2.Leave
         ' Leaving a field rewrites it as a Decimal. Text that CDec rejects falls back to Val's
         ' leading number, or 0.
-        Try : sender.text = CDec(sender.text) : Catch ex As Exception : sender.text = CDec(Val(sender.text)) : End Try
+        Try : sender.text = CDec(sender.text) : Catch ex As Exception : sender.text = CDec(Val(sender.text.Replace(",", "."))) : End Try
     End Sub
     Private Sub prit_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles prit.MouseEnter, g_vsas.MouseEnter, t.MouseEnter, vmaxL.MouseEnter, vita.MouseEnter, t2.MouseEnter, onum.MouseEnter, g_vibr.MouseEnter, sums.MouseEnter, podogrev.MouseEnter, L.MouseEnter, H.MouseEnter, koH.MouseEnter, kpH.MouseEnter, koL.MouseEnter, kpL.MouseEnter, krugL.MouseEnter, pryamL.MouseEnter, krugH.MouseEnter, pryamH.MouseEnter, tip_vibr.MouseEnter, tip_vsas.MouseEnter, CheckBox1.MouseEnter, ComboBox2.MouseEnter, stype.MouseEnter, poetag.MouseEnter, helper.MouseEnter
         ' Help is chosen by control Name, so renaming a control drops its help text.

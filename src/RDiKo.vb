@@ -236,7 +236,7 @@ Public Class RDiKo
         Catch ex As Exception
             ' Val reads up to the first character it cannot parse, so such text becomes its
             ' leading number or 0.
-            sender.text = CDec(Val(sender.text))
+            sender.text = CDec(Val(sender.text.Replace(",", ".")))
         End Try
     End Sub
 

@@ -128,7 +128,7 @@ Public Class RO
         Try
             sender.text = CDec(sender.text)
         Catch ex As Exception
-            sender.text = CDec(Val(sender.text))
+            sender.text = CDec(Val(sender.text.Replace(",", ".")))
         End Try
     End Sub
 

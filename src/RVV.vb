@@ -134,7 +134,7 @@ Public Class RVV
             sender.text = CDec(sender.text)
         Catch ex As Exception
             ' Val reads only the leading number and ignores culture, so "12abc" becomes 12.
-            sender.text = CDec(Val(sender.text))
+            sender.text = CDec(Val(sender.text.Replace(",", ".")))
         End Try
     End Sub
 

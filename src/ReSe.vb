@@ -130,7 +130,7 @@ Public Class ReSe
             ' If CDec fails, Val takes the leading number, and text with no number becomes 0.
             sender.text = CDec(sender.text)
         Catch ex As Exception
-            sender.text = CDec(Val(sender.text))
+            sender.text = CDec(Val(sender.text.Replace(",", ".")))
         End Try
     End Sub
 #End Region

@@ -38,9 +38,9 @@ Public Class VE
         Try
             sender.text = CDec(sender.text) ' пробуем преобразовать
         Catch ex As Exception 'если он наткнулся на ошибку
-            ' Val reads only a leading number with a dot as separator, so empty or unparsable text
-            ' becomes 0.
-            sender.text = CDec(Val(sender.text)) ' то преобразует через Val
+            ' Val reads only a leading number with a dot as separator, so a comma is swapped for it;
+            ' empty or unparsable text becomes 0.
+            sender.text = CDec(Val(sender.text.Replace(",", "."))) ' то преобразует через Val
         End Try
     End Sub
 

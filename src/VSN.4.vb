@@ -385,9 +385,9 @@ Partial Public Class VSN
 
         Catch ex As Exception
 
-            ' Val reads only a leading number with "." as separator, so "12abc" becomes 12 and an
-            ' empty box becomes 0.
-            sender.text = CDec(Val(sender.text))
+            ' Val reads only a leading number with "." as separator, so a comma is swapped for it;
+            ' "12abc" becomes 12 and an empty box becomes 0.
+            sender.text = CDec(Val(sender.text.Replace(",", ".")))
 
         End Try
 

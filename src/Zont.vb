@@ -73,7 +73,7 @@ Public Class Zont
         Catch ex As Exception
             ' When the text is not a valid number, Val keeps its leading numeric part, or 0 if
             ' there is none.
-            sender.text = CDec(Val(sender.text))
+            sender.text = CDec(Val(sender.text.Replace(",", ".")))
         End Try
     End Sub
 

@@ -397,7 +397,7 @@ Public Class FVV
         Catch ex As System.Exception
             ' If CDec fails, Val reads only the leading number, so text that cannot be parsed
             ' becomes 0.
-            sender.text = CDec(Val(sender.text))
+            sender.text = CDec(Val(sender.text.Replace(",", ".")))
 
         End Try
     End Sub

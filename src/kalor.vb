@@ -24,7 +24,7 @@ Public Class kalor
             sender.text = CDec(sender.text)
         Catch ex As Exception
             ' Val stops at the first unreadable character and gives 0 for empty text.
-            sender.text = CDec(Val(sender.text))
+            sender.text = CDec(Val(sender.text.Replace(",", ".")))
         End Try
     End Sub
 

@@ -70,6 +70,10 @@ Public Class RVVTests
             Using okno = Start()
                 Dim m = Vozduhovod(okno)
                 Vvod(m, "vmax", "2,5", "sum", "1,5", "L", "2,5")
+                ' The speed box is left (Decimaler); the other two are read by Test1 alone.
+                Dim vmax = Ctl(m, "vmax")
+                vmax.GetType().GetMethod("OnLeave", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(vmax, {EventArgs.Empty})
+                Assert.Equal("2.5", vmax.Text)
                 Klik(m, "podbor")
                 ' 1000 м³/ч at 2,5 м/с needs 111111 мм².
                 Assert.Equal("2.5|1.5|2.5|111111|4.9", Tekst(m, "vmax", "sum", "L", "srasch", "final"))
