@@ -268,47 +268,43 @@ Public Class DrDi
             Me.onum.Text = H
         End Try
 
-        Dim iv As Single = v
-        If iv < 0.01 Then
-            iv = 0.01
-            Me.vmax_a.Text = iv
+        If v < 0.01 Then
+            v = 0.01
+            Me.vmax_a.Text = v
         End If
-        If iv > 15 Then
-            iv = 15
-            Me.vmax_a.Text = iv
+        If v > 15 Then
+            v = 15
+            Me.vmax_a.Text = v
         End If
 
         ' g is clamped after velocity because its ceiling gm comes from the already-clamped
         ' velocity.
-        Dim ig As Integer = g
-        Dim gm As Single = vdhvd.maxmax_g(iv)
-        If ig < 0 Then
-            ig = 0
-            Me.g.Text = ig
+        Dim gm As Single = vdhvd.maxmax_g(v)
+        If g < 0 Then
+            g = 0
+            Me.g.Text = g
         End If
-        If ig > gm Then
-            ig = gm
-            Me.g.Text = ig
-        End If
-
-        Dim it As Single = t
-        If it < -120 Then
-            it = -120
-            Me.t.Text = it
-        End If
-        If it > 120 Then
-            it = 120
-            Me.t.Text = it
+        If g > gm Then
+            g = gm
+            Me.g.Text = g
         End If
 
-        Dim iH As Integer = H
-        If iH < 0 Then
-            iH = 0
-            Me.onum.Text = iH
+        If t < -120 Then
+            t = -120
+            Me.t.Text = t
         End If
-        If iH > 5000 Then
-            iH = 5000
-            Me.onum.Text = iH
+        If t > 120 Then
+            t = 120
+            Me.t.Text = t
+        End If
+
+        If H < 0 Then
+            H = 0
+            Me.onum.Text = H
+        End If
+        If H > 5000 Then
+            H = 5000
+            Me.onum.Text = H
         End If
         ' Returns 0 when a size is selected, 1 when none is selected, and 2 when gm is zero.
         ' Calculate_A only stops on 2, so the Подбор button (index −1) still runs.
@@ -328,36 +324,35 @@ Public Class DrDi
             data_drd.Text = d
         End Try
 
-        Dim di As Single = d
         If pryamaya_drd.Checked Then
-            If di < 0 Then
-                di = 0
-                data_drd.Text = di
+            If d < 0 Then
+                d = 0
+                data_drd.Text = d
             End If
-            If di > 5000 Then
-                di = 5000
-                data_drd.Text = di
+            If d > 5000 Then
+                d = 5000
+                data_drd.Text = d
             End If
         End If
         If Obratnaya_drd.Checked Then
             If zdiam_drd.Checked Then
-                If di < 0 Then
-                    di = 0
-                    data_drd.Text = di
+                If d < 0 Then
+                    d = 0
+                    data_drd.Text = d
                 End If
-                If di > 1000 Then
-                    di = 1000
-                    data_drd.Text = di
+                If d > 1000 Then
+                    d = 1000
+                    data_drd.Text = d
                 End If
             End If
             If zfnaf_drd.Checked Then
-                If di < 0.1 Then
-                    di = 0.1
-                    data_drd.Text = di
+                If d < 0.1 Then
+                    d = 0.1
+                    data_drd.Text = d
                 End If
-                If di > 1 Then
-                    di = 1
-                    data_drd.Text = di
+                If d > 1 Then
+                    d = 1
+                    data_drd.Text = d
                 End If
             End If
         End If

@@ -98,8 +98,8 @@ Public Class DrKl
 
         ' Clearing leaves ComboBox1.SelectedIndex at -1. Until a size is picked, Test1 reports 1.
         ComboBox1.Items.Clear()
-        For Each mmm As Object In vdhvd.ComboBox1.Items
-            ComboBox1.Items.Add(mmm)
+        For Each item As Object In vdhvd.ComboBox1.Items
+            ComboBox1.Items.Add(item)
         Next
         PrObr()
     End Sub
@@ -671,12 +671,12 @@ Public Class DrKl
         If CDbl(z_a.Text) = 0D Then clear_vv() : Exit Sub
 
         If Obratnaya_drkl.Checked Then
-            Dim iqsec As Short = ComboBox7.SelectedItem, qsec As Short = data_drkl.Text
+            Dim lopasti As Short = ComboBox7.SelectedItem, alfa As Short = data_drkl.Text
             ' Keeps the row inside tdk's 0..90 range even when data_drkl was not clamped first.
-            If qsec < 0S Then qsec = 0S
-            If qsec > 90S Then qsec = 90S
-            alfa_drkl.Text = qsec
-            kms_drkl.Text = tdk(qsec, iqsec)
+            If alfa < 0S Then alfa = 0S
+            If alfa > 90S Then alfa = 90S
+            alfa_drkl.Text = alfa
+            kms_drkl.Text = tdk(alfa, lopasti)
             ' Loss = coefficient × dynamic pressure, rounded to 0.1 Pa. Example: round duct at 30°
             ' gives 2.5 × 9.6 Pa = 24.0 Pa.
             mes_drkl.Text = Math.Round(CDec(kms_drkl.Text) * CDec(z_a.Text), 1)
@@ -686,7 +686,7 @@ Public Class DrKl
         End If
 
         If Pryamaya_drkl.Checked Then
-            Dim iqsec As Short = ComboBox7.SelectedItem, qsec As Short = data_drkl.Text, noz As Decimal, res As Decimal
+            Dim lopasti As Short = ComboBox7.SelectedItem, davlenie As Short = data_drkl.Text, kms As Decimal, mes As Decimal
 
             ' Scans angles upward and stops at the first one whose loss reaches the requested
             ' pressure. Every tdk column is non-decreasing, so this is the smallest angle that
@@ -695,12 +695,12 @@ Public Class DrKl
             ' requested: 27° gives 19.6 Pa and 28° gives 21.3 Pa, so the result is 28°, 2.13 and
             ' 21.3 Pa.
             For x As Short = 0S To 90S
-                noz = tdk(x, iqsec)
-                res = noz * CDec(z_a.Text)
-                If qsec <= res Then
+                kms = tdk(x, lopasti)
+                mes = kms * CDec(z_a.Text)
+                If davlenie <= mes Then
                     alfa_drkl.Text = x
-                    kms_drkl.Text = noz
-                    mes_drkl.Text = Math.Round(res, 1)
+                    kms_drkl.Text = kms
+                    mes_drkl.Text = Math.Round(mes, 1)
                     Exit Sub
                 End If
             Next
@@ -724,91 +724,80 @@ Public Class DrKl
     ''' -120..120 °C and the altitude to 0..5000 m.
     ''' </summary>
     Private Function Test1() As Byte
-        Dim outintG, outintH As Int32
-        Dim outfMaxV, outfTemp As Single
-        Dim intG, intH As Integer
-        Dim floatMaxV, floatTemp As Single
-        Dim mn As Single
+        Dim g_val, o_val As Int32
+        Dim v_val, t_val As Single
+        Dim g_max As Single
 
         Test1 = 2
 
         Try
-            outintG = Convert.ToInt32(CDec(g.Text))
+            g_val = Convert.ToInt32(CDec(g.Text))
         Catch
-            outintG = Val(g.Text)
-            g.Text = outintG
+            g_val = Val(g.Text)
+            g.Text = g_val
         End Try
 
         Try
-            outfMaxV = Convert.ToSingle(CDec(vmax_a.Text))
+            v_val = Convert.ToSingle(CDec(vmax_a.Text))
         Catch
             vmax_a.Text = vmax_a.Text.Replace(",", ".")
-            outfMaxV = Val(vmax_a.Text)
-            vmax_a.Text = outfMaxV
+            v_val = Val(vmax_a.Text)
+            vmax_a.Text = v_val
         End Try
 
         Try
-            outfTemp = Convert.ToSingle(CDec(t.Text))
+            t_val = Convert.ToSingle(CDec(t.Text))
         Catch
             t.Text = t.Text.Replace(",", ".")
-            outfTemp = Val(t.Text)
-            t.Text = outfTemp
+            t_val = Val(t.Text)
+            t.Text = t_val
         End Try
 
         Try
-            outintH = Convert.ToInt32(CDec(onum.Text))
+            o_val = Convert.ToInt32(CDec(onum.Text))
         Catch
-            outintH = Val(onum.Text)
-            onum.Text = outintH
+            o_val = Val(onum.Text)
+            onum.Text = o_val
         End Try
 
-        ' The speed is clamped first because the flow limit mn is derived from it.
-        floatMaxV = outfMaxV
+        ' The speed is clamped first because the flow limit g_max is derived from it.
+        If v_val < 0.01 Then v_val = 0.01 : vmax_a.Text = v_val
+        If v_val > 15 Then v_val = 15 : vmax_a.Text = v_val
 
-        If floatMaxV < 0.01 Then floatMaxV = 0.01 : vmax_a.Text = floatMaxV
-        If floatMaxV > 15 Then floatMaxV = 15 : vmax_a.Text = floatMaxV
+        g_max = vdhvd.maxmax_g(v_val)
 
-        intG = outintG
-        mn = vdhvd.maxmax_g(floatMaxV)
+        If g_val < 0 Then g_val = 0 : g.Text = g_val
+        If g_val > g_max Then g_val = g_max : g.Text = g_val
 
-        If intG < 0 Then intG = 0 : g.Text = intG
-        If intG > mn Then intG = mn : g.Text = intG
+        If t_val < (-120) Then t_val = -120 : t.Text = t_val
+        If t_val > 120 Then t_val = 120 : t.Text = t_val
 
-        floatTemp = outfTemp
-
-        If floatTemp < (-120) Then floatTemp = -120 : t.Text = floatTemp
-        If floatTemp > 120 Then floatTemp = 120 : t.Text = floatTemp
-
-        intH = outintH
-
-        If intH < 0 Then intH = 0 : onum.Text = intH
-        If intH > 5000 Then intH = 5000 : onum.Text = intH
+        If o_val < 0 Then o_val = 0 : onum.Text = o_val
+        If o_val > 5000 Then o_val = 5000 : onum.Text = o_val
 
         ' A zero flow limit from maxmax_g overrides the result with 2, so Calculate_A stops.
         If ComboBox1.SelectedIndex = -1 Then Test1 = 1 Else Test1 = 0
-        If mn = 0 Then Test1 = 2
+        If g_max = 0 Then Test1 = 2
     End Function
     Private Function Test2() As Byte
-        Dim outfTemp As Single
+        Dim d_val As Single
         Try
-            outfTemp = Convert.ToSingle(CDec(data_drkl.Text))
+            d_val = Convert.ToSingle(CDec(data_drkl.Text))
         Catch
             data_drkl.Text = data_drkl.Text.Replace(",", ".")
-            outfTemp = Val(data_drkl.Text)
-            data_drkl.Text = outfTemp
+            d_val = Val(data_drkl.Text)
+            data_drkl.Text = d_val
         End Try
-        Dim floatTemp As Single = outfTemp
-
 
         ' The direct task takes a pressure of 0..5000 Pa. The inverse task takes an angle of
         ' 0..90°, which matches the rows of tdk.
         If Pryamaya_drkl.Checked Then
-            If floatTemp < 0 Then floatTemp = 0S : data_drkl.Text = floatTemp
-            If floatTemp > 5000S Then floatTemp = 5000S : data_drkl.Text = floatTemp
+            If d_val < 0 Then d_val = 0 : data_drkl.Text = d_val
+            If d_val > 5000 Then d_val = 5000 : data_drkl.Text = d_val
         End If
         If Obratnaya_drkl.Checked Then
-            If floatTemp < 0 Then floatTemp = 0S : data_drkl.Text = floatTemp
-            If floatTemp > 90S Then floatTemp = 90S : data_drkl.Text = floatTemp
+            If d_val < 0 Then d_val = 0 : data_drkl.Text = d_val
+            If d_val > 90 Then d_val = 90 : data_drkl.Text = d_val
         End If
     End Function
 #End Region

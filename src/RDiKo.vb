@@ -256,107 +256,98 @@ Public Class RDiKo
     ''' has no selection, otherwise 0. Callers stop only on values above 1.
     ''' </summary>
     Private Function Test1() As Byte
-        Dim input1 As Integer
-        Dim input2 As Single
-        Dim input3 As Single
-        Dim input4 As Integer
-        '--------------------------------------------------
-        Dim min1 As Integer
-        Dim inputM1, inputM2, minsm As Single
-        Dim min4 As Integer
+        Dim g_val As Integer
+        Dim va_val, vb_val As Single
+        Dim t_val As Single
+        Dim o_val As Integer
         '--------------------------------------------------
         Dim Result_Test As Byte = 2
 
         Try
             ' Flow and altitude are held as Integer, so their clamps work on whole numbers.
-            input1 = CDec(g.Text)
+            g_val = CDec(g.Text)
         Catch ex As Exception
-            input1 = Val(g.Text)
-            g.Text = input1
+            g_val = Val(g.Text)
+            g.Text = g_val
         End Try
 
         Try
-            input2 = CDec(vmax_a.Text)
+            va_val = CDec(vmax_a.Text)
         Catch ex As Exception
             vmax_a.Text = vmax_a.Text.Replace(",", ".")
-            input2 = Val(vmax_a.Text)
-            vmax_a.Text = input2
+            va_val = Val(vmax_a.Text)
+            vmax_a.Text = va_val
         End Try
-        inputM1 = input2
-        If (inputM1 < 0.01) Then
-            inputM1 = 0.01
-            vmax_a.Text = inputM1
+        If (va_val < 0.01) Then
+            va_val = 0.01
+            vmax_a.Text = va_val
         End If
-        If (inputM1 > 15) Then
-            inputM1 = 15
-            vmax_a.Text = inputM1
+        If (va_val > 15) Then
+            va_val = 15
+            vmax_a.Text = va_val
         End If
 
         Try
-            input2 = CDec(vmax_b.Text)
+            vb_val = CDec(vmax_b.Text)
         Catch ex As Exception
             vmax_b.Text = vmax_b.Text.Replace(",", ".")
-            input2 = Val(vmax_b.Text)
-            vmax_b.Text = input2
+            vb_val = Val(vmax_b.Text)
+            vmax_b.Text = vb_val
         End Try
 
         Try
-            input3 = CDec(t.Text)
+            t_val = CDec(t.Text)
         Catch ex As Exception
             t.Text = t.Text.Replace(",", ".")
-            input3 = Val(t.Text)
-            t.Text = input3
+            t_val = Val(t.Text)
+            t.Text = t_val
         End Try
 
         Try
-            input4 = CDec(onum.Text)
+            o_val = CDec(onum.Text)
         Catch ex As Exception
-            input4 = Val(onum.Text)
-            onum.Text = input4
+            o_val = Val(onum.Text)
+            onum.Text = o_val
         End Try
 
         '-----------------------------------
-        inputM2 = input2
-        If (inputM2 < 0.01) Then
-            inputM2 = 0.01
-            vmax_b.Text = inputM2
+        If (vb_val < 0.01) Then
+            vb_val = 0.01
+            vmax_b.Text = vb_val
         End If
-        If (inputM2 > 15) Then
-            inputM2 = 15
-            vmax_b.Text = inputM2
+        If (vb_val > 15) Then
+            vb_val = 15
+            vmax_b.Text = vb_val
         End If
-        min1 = input1
         ' The flow ceiling comes from vdhvd for the lower of the clamped velocity limits, as the
         ' flow passes both sections, so it is read after those clamps.
-        Dim max_g As Single = vdhvd.maxmax_g(Math.Min(inputM1, inputM2))
-        If (min1 < 0) Then
-            min1 = 0
-            g.Text = min1
+        Dim max_g As Single = vdhvd.maxmax_g(Math.Min(va_val, vb_val))
+        If (g_val < 0) Then
+            g_val = 0
+            g.Text = g_val
         End If
-        If (min1 > max_g) Then
-            min1 = max_g
-            g.Text = min1
+        If (g_val > max_g) Then
+            g_val = max_g
+            g.Text = g_val
         End If
 
         '-----------------------------------
-        minsm = input3
-        If (minsm < -120) Then
-            minsm = -120
-            t.Text = minsm
+        If (t_val < -120) Then
+            t_val = -120
+            t.Text = t_val
         End If
-        If (minsm > 120) Then
-            minsm = 120
-            t.Text = minsm
+        If (t_val > 120) Then
+            t_val = 120
+            t.Text = t_val
         End If
         '-----------------------------
-        min4 = input4
-        If (min4 < 0) Then
-            min4 = 0
-            onum.Text = min4
+        If (o_val < 0) Then
+            o_val = 0
+            onum.Text = o_val
         End If
-        If (min4 > 5000) Then
-            min4 = 5000
-            onum.Text = min4
+        If (o_val > 5000) Then
+            o_val = 5000
+            onum.Text = o_val
         End If
         '----------------------------------
         If ComboBox1.SelectedIndex = -1 Then

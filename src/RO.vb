@@ -252,67 +252,63 @@ Public Class RO
     Private Function Test1() As Byte
         Test1 = 2
 
-        Dim ig1 As Integer
+        Dim g_val As Integer
         Try
-            ig1 = Convert.ToInt32(CDec(g.Text))
+            g_val = Convert.ToInt32(CDec(g.Text))
         Catch
-            ig1 = CInt(Val(g.Text))
-            g.Text = ig1
+            g_val = CInt(Val(g.Text))
+            g.Text = g_val
         End Try
 
-        Dim iv1 As Single
+        Dim v_val As Single
         Try
-            iv1 = Convert.ToSingle(CDec(vmax_a.Text))
+            v_val = Convert.ToSingle(CDec(vmax_a.Text))
         Catch
             ' Val reads only "." as the decimal separator, so commas are replaced before the
             ' fallback parse.
             vmax_a.Text = vmax_a.Text.Replace(",", ".")
-            iv1 = CSng(Val(vmax_a.Text))
-            vmax_a.Text = iv1
+            v_val = CSng(Val(vmax_a.Text))
+            vmax_a.Text = v_val
         End Try
 
-        Dim it1 As Single
+        Dim t_val As Single
         Try
-            it1 = Convert.ToSingle(CDec(t.Text))
+            t_val = Convert.ToSingle(CDec(t.Text))
         Catch
             t.Text = t.Text.Replace(",", ".")
-            it1 = CSng(Val(t.Text))
-            t.Text = it1
+            t_val = CSng(Val(t.Text))
+            t.Text = t_val
         End Try
 
-        Dim ih1 As Integer
+        Dim o_val As Integer
         Try
-            ih1 = Convert.ToInt32(CDec(onum.Text))
+            o_val = Convert.ToInt32(CDec(onum.Text))
         Catch
-            ih1 = CInt(Val(onum.Text))
-            onum.Text = ih1
+            o_val = CInt(Val(onum.Text))
+            onum.Text = o_val
         End Try
 
         '------Проверки максимальной скорости-------------
-        Dim iv2 As Single = iv1
-        If iv2 < 0.01 Then iv2 = 0.01 : vmax_a.Text = iv2
-        If iv2 > 15 Then iv2 = 15 : vmax_a.Text = iv2
+        If v_val < 0.01 Then v_val = 0.01 : vmax_a.Text = v_val
+        If v_val > 15 Then v_val = 15 : vmax_a.Text = v_val
         '---------Корректировка расхода----------------
-        Dim ig2 As Integer = ig1
-        Dim ig3 As Single = vdhvd.maxmax_g(iv2)
-        If ig2 < 0 Then ig2 = 0 : g.Text = CStr(ig2)
+        Dim g_max As Single = vdhvd.maxmax_g(v_val)
+        If g_val < 0 Then g_val = 0 : g.Text = CStr(g_val)
         ' Flow is capped by the maximum that maxmax_g allows for the clamped velocity.
-        If ig2 > ig3 Then ig2 = ig3 : g.Text = CStr(ig2)
+        If g_val > g_max Then g_val = g_max : g.Text = CStr(g_val)
         '------Проверка температуры-------------
-        Dim it2 As Single = it1
-        If it2 < -120 Then it2 = -120 : t.Text = CStr(it2)
-        If it2 > 120 Then it2 = 120 : t.Text = CStr(it2)
+        If t_val < -120 Then t_val = -120 : t.Text = CStr(t_val)
+        If t_val > 120 Then t_val = 120 : t.Text = CStr(t_val)
         '----------------------------------------------------
-        Dim ih2 As Integer = ih1
-        If ih2 < 0 Then ih2 = 0 : onum.Text = CStr(ih2)
-        If ih2 > 5000 Then ih2 = 5000 : onum.Text = CStr(ih2)
+        If o_val < 0 Then o_val = 0 : onum.Text = CStr(o_val)
+        If o_val > 5000 Then o_val = 5000 : onum.Text = CStr(o_val)
 
         If ComboBox1.SelectedIndex = -1 Then
             Test1 = 1
         Else
             Test1 = 0
         End If
-        If ig3 = 0 Then Test1 = 2
+        If g_max = 0 Then Test1 = 2
     End Function
 
     Private Function Test2() As Byte

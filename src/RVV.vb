@@ -145,9 +145,6 @@ Public Class RVV
     ''' </summary>
     Private Function Test1() As Byte
         Dim g As Integer
-        Dim Lr As Single
-        Dim sumr As Single
-        Dim vvmax As Single
         Dim t As Single
         Dim onum As Integer
         Dim kst As Single
@@ -156,9 +153,6 @@ Public Class RVV
         Dim L As Single
         Dim sum As Single
         Dim vmax As Single
-        Dim [To] As Single
-        Dim Ho As Integer
-        Dim kstt As Single
 
         Test1 = 2
 
@@ -202,49 +196,43 @@ Public Class RVV
 
         ' Velocity is clamped before the flow check because the flow limit gmax is derived from
         ' the clamped velocity.
-        vvmax = vmax
-        If vvmax < 0.01 Then vvmax = 0.01 : Me.vmax.Text = vvmax
-        If vvmax > 15 Then vvmax = 15 : Me.vmax.Text = vvmax
+        If vmax < 0.01 Then vmax = 0.01 : Me.vmax.Text = vmax
+        If vmax > 15 Then vmax = 15 : Me.vmax.Text = vmax
 
-        gmax = vdhvd.maxmax_g(vvmax)
+        gmax = vdhvd.maxmax_g(vmax)
 
         If g < 0 Then g = 0 : Me.g.Text = g
         If g > gmax Then g = gmax : Me.g.Text = g
 
-        [To] = t
-        If [To] < -120 Then [To] = -120 : Me.t.Text = [To]
-        If [To] > 120 Then [To] = 120 : Me.t.Text = [To]
+        If t < -120 Then t = -120 : Me.t.Text = t
+        If t > 120 Then t = 120 : Me.t.Text = t
 
-        Ho = onum
-        If Ho < 0 Then Ho = 0 : Me.onum.Text = Ho
-        If Ho > 5000 Then Ho = 5000 : Me.onum.Text = Ho
+        If onum < 0 Then onum = 0 : Me.onum.Text = onum
+        If onum > 5000 Then onum = 5000 : Me.onum.Text = onum
 
-        kstt = kst
-        If kstt < 0.1 Then kstt = 0.1 : Me.ComboBox2.Text = kstt
-        If kstt > 15 Then kstt = 15 : Me.ComboBox2.Text = kstt
+        If kst < 0.1 Then kst = 0.1 : Me.ComboBox2.Text = kst
+        If kst > 15 Then kst = 15 : Me.ComboBox2.Text = kst
 
 
         Try
-            sumr = Convert.ToSingle(CDec(Me.sum.Text))
+            sum = Convert.ToSingle(CDec(Me.sum.Text))
         Catch
             Me.sum.Text = Me.sum.Text.Replace(",", ".")
-            sumr = Val(Me.sum.Text)
-            Me.sum.Text = CStr(sumr)
+            sum = Val(Me.sum.Text)
+            Me.sum.Text = CStr(sum)
         End Try
 
-        sum = sumr
         If sum < 0 Then sum = 0 : Me.sum.Text = sum
         If sum > 5000 Then sum = 5000 : Me.sum.Text = sum
 
         Try
-            Lr = Convert.ToSingle(CDec(Me.L.Text))
+            L = Convert.ToSingle(CDec(Me.L.Text))
         Catch
             Me.L.Text = Me.L.Text.Replace(",", ".")
-            Lr = Val(Me.L.Text)
-            Me.L.Text = CStr(Lr)
+            L = Val(Me.L.Text)
+            Me.L.Text = CStr(L)
         End Try
 
-        L = Lr
         If L < 0 Then L = 0 : Me.L.Text = L
         If L > 5000 Then L = 5000 : Me.L.Text = L
 

@@ -247,81 +247,74 @@ Public Class ReSe
 #Region "проверка вводимых значений"
 
     Private Function Test1() As Byte
-        Dim a As Integer
-        Dim c As Single
-        Dim d As Single
-        Dim b As Integer
-        Dim e, f As Integer
-        Dim h, i, j As Single
+        Dim g_val As Integer
+        Dim v_val As Single
+        Dim t_val As Single
+        Dim o_val As Integer
+        Dim g_max As Single
         ' 2 = error, 1 = no list entry chosen, 0 = ready. A zero flow limit from maxmax_g forces
         ' 2.
         Test1 = 2 'изначально ошибка
         Try
-            a = CDec(g.Text)
+            g_val = CDec(g.Text)
         Catch
-            a = Val(g.Text)
-            g.Text = a
+            g_val = Val(g.Text)
+            g.Text = g_val
         End Try
         Try
-            c = CDec(vmax_a.Text)
+            v_val = CDec(vmax_a.Text)
         Catch
             vmax_a.Text = vmax_a.Text.Replace(",", ".")
-            c = Val(vmax_a.Text)
-            vmax_a.Text = c
+            v_val = Val(vmax_a.Text)
+            vmax_a.Text = v_val
         End Try
         Try
-            d = CDec(t.Text)
+            t_val = CDec(t.Text)
         Catch
             t.Text = t.Text.Replace(",", ".")
-            d = Val(t.Text)
-            t.Text = d
+            t_val = Val(t.Text)
+            t.Text = t_val
         End Try
         Try
-            b = CDec(onum.Text)
+            o_val = CDec(onum.Text)
         Catch
-            b = Val(onum.Text)
-            onum.Text = b
+            o_val = Val(onum.Text)
+            onum.Text = o_val
         End Try
 
         ' Velocity is clamped to 0.01..15 first because the flow cap is taken from maxmax_g at
         ' that velocity.
-        i = c
-        If i < 0.01 Then i = 0.01 : vmax_a.Text = i
-        If i > 15 Then i = 15 : vmax_a.Text = i
-        e = a
-        h = vdhvd.maxmax_g(i)
-        If e < 0 Then e = 0 : g.Text = e
-        If e > h Then e = h : g.Text = e
-        j = d
+        If v_val < 0.01 Then v_val = 0.01 : vmax_a.Text = v_val
+        If v_val > 15 Then v_val = 15 : vmax_a.Text = v_val
+        g_max = vdhvd.maxmax_g(v_val)
+        If g_val < 0 Then g_val = 0 : g.Text = g_val
+        If g_val > g_max Then g_val = g_max : g.Text = g_val
         ' Temperature is kept within -120..120 °C and altitude within 0..5000 m.
-        If j < -120 Then j = -120 : t.Text = j
-        If j > 120 Then j = 120 : t.Text = j
-        f = b
-        If f < 0 Then f = 0 : onum.Text = f
-        If f > 5000 Then f = 5000 : onum.Text = f
+        If t_val < -120 Then t_val = -120 : t.Text = t_val
+        If t_val > 120 Then t_val = 120 : t.Text = t_val
+        If o_val < 0 Then o_val = 0 : onum.Text = o_val
+        If o_val > 5000 Then o_val = 5000 : onum.Text = o_val
 
         If Me.ComboBox1.SelectedIndex = -1 Then
             Test1 = 1
         Else
             Test1 = 0
         End If
-        If h = 0 Then Test1 = 2
+        If g_max = 0 Then Test1 = 2
     End Function
 
     Private Function Test2() As Byte
-        Dim c As Single
+        Dim f_val As Single
 
         Try
-            c = CDec(fnaf_Resh.Text)
+            f_val = CDec(fnaf_Resh.Text)
         Catch
             fnaf_Resh.Text = fnaf_Resh.Text.Replace(",", ".")
-            c = Val(fnaf_Resh.Text)
-            fnaf_Resh.Text = c
+            f_val = Val(fnaf_Resh.Text)
+            fnaf_Resh.Text = f_val
         End Try
-        Dim d As Single
-        d = c
-        If d < 0.05 Then d = 0.05 : fnaf_Resh.Text = d
-        If d > 0.95 Then d = 0.95 : fnaf_Resh.Text = d
+        If f_val < 0.05 Then f_val = 0.05 : fnaf_Resh.Text = f_val
+        If f_val > 0.95 Then f_val = 0.95 : fnaf_Resh.Text = f_val
     End Function
 #End Region
 

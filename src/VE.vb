@@ -121,150 +121,138 @@ Public Class VE
     End Sub
 
     Private Function Test1() As Byte
-        ' 0 means both sections are selected, 1 means a section is missing, and 2 means Gmax is 0.
+        ' 0 means both sections are selected, 1 means a section is missing, and 2 means g_max is 0.
         Test1 = 2 '0 - OK, 1, 2 - есть какая-то ошибка в выборе сечений
-        Dim gtest As Integer
-        Dim vmaxtest As Single
-        Dim ttest As Single
-        Dim t2test As Single
-        Dim onumtest As Integer
-        Dim select1test As Single
+        Dim g_val As Integer
+        Dim v_val As Single
+        Dim t_val As Single
+        Dim t2_val As Single
+        Dim o_val As Integer
+        Dim k_val As Single
         Try
-            gtest = CInt(CDec(g.Text))
+            g_val = CInt(CDec(g.Text))
         Catch
-            gtest = Val(g.Text)
-            g.Text = gtest
+            g_val = Val(g.Text)
+            g.Text = g_val
         End Try
         Try
-            vmaxtest = CSng(CDec(vmax.Text))
+            v_val = CSng(CDec(vmax.Text))
         Catch
             vmax.Text = vmax.Text.Replace(",", ".")
-            vmaxtest = Val(vmax.Text)
-            vmax.Text = vmaxtest
+            v_val = Val(vmax.Text)
+            vmax.Text = v_val
         End Try
         Try
-            ttest = CSng(CDec(t.Text))
+            t_val = CSng(CDec(t.Text))
         Catch
             t.Text = t.Text.Replace(",", ".")
-            ttest = Val(t.Text)
-            t.Text = ttest
+            t_val = Val(t.Text)
+            t.Text = t_val
         End Try
         Try
-            t2test = CSng(CDec(t2.Text))
+            t2_val = CSng(CDec(t2.Text))
         Catch
             t2.Text = t2.Text.Replace(",", ".")
-            t2test = Val(t2.Text)
-            t2.Text = t2test
+            t2_val = Val(t2.Text)
+            t2.Text = t2_val
         End Try
         Try
-            onumtest = CInt(CDec(onum.Text))
+            o_val = CInt(CDec(onum.Text))
         Catch
-            onumtest = Val(onum.Text)
-            onum.Text = onumtest
+            o_val = Val(onum.Text)
+            onum.Text = o_val
         End Try
         Try
-            select1test = CSng(CDec(ComboBox2.Text))
+            k_val = CSng(CDec(ComboBox2.Text))
         Catch
             ComboBox2.Text = ComboBox2.Text.Replace(",", ".")
-            select1test = Val(ComboBox2.Text)
-            ComboBox2.Text = select1test
+            k_val = Val(ComboBox2.Text)
+            ComboBox2.Text = k_val
         End Try
         '-----------------------------------------------
-        Dim VmaxTestS As Single = vmaxtest
         ' Each clamped value is written back to its box, because calculate reads the boxes, not
         ' these locals.
-        If VmaxTestS < 0.01 Then VmaxTestS = 0.01 : vmax.Text = VmaxTestS
-        If VmaxTestS > 15 Then VmaxTestS = 15 : vmax.Text = VmaxTestS
+        If v_val < 0.01 Then v_val = 0.01 : vmax.Text = v_val
+        If v_val > 15 Then v_val = 15 : vmax.Text = v_val
         '---------------------------
-        Dim GtestS As Integer = gtest
         ' The airflow limit depends on the clamped speed, so vmax must be clamped first.
-        Dim Gmax As Single = vdhvdL.maxmax_g(VmaxTestS)
-        If GtestS < 0 Then GtestS = 0 : g.Text = GtestS
-        If GtestS > Gmax Then GtestS = Gmax : g.Text = GtestS
+        Dim g_max As Single = vdhvdL.maxmax_g(v_val)
+        If g_val < 0 Then g_val = 0 : g.Text = g_val
+        If g_val > g_max Then g_val = g_max : g.Text = g_val
         '---------------------------
-        Dim T2testS As Single = t2test
-        If T2testS < -40 Then T2testS = -40 : t2.Text = T2testS
-        If T2testS > 40 Then T2testS = 40 : t2.Text = T2testS
+        If t2_val < -40 Then t2_val = -40 : t2.Text = t2_val
+        If t2_val > 40 Then t2_val = 40 : t2.Text = t2_val
         '---------------------------
-        Dim TtestS As Single = ttest
         ' t2 is clamped first because it is the lower bound for t.
-        If TtestS < T2testS Then TtestS = T2testS : t.Text = TtestS
-        If TtestS > 120 Then TtestS = 120 : t.Text = TtestS
+        If t_val < t2_val Then t_val = t2_val : t.Text = t_val
+        If t_val > 120 Then t_val = 120 : t.Text = t_val
         '---------------------------
-        Dim onumtestS As Integer = onumtest
-        If onumtestS < 0 Then onumtestS = 0 : onum.Text = onumtestS
-        If onumtestS > 5000 Then onumtestS = 5000 : onum.Text = onumtestS
+        If o_val < 0 Then o_val = 0 : onum.Text = o_val
+        If o_val > 5000 Then o_val = 5000 : onum.Text = o_val
         '-----------------------------------------------
-        Dim selectS As Single = select1test
-        If selectS < 0.1 Then selectS = 0.1 : ComboBox2.Text = selectS
-        If selectS > 15 Then selectS = 15 : ComboBox2.Text = selectS
+        If k_val < 0.1 Then k_val = 0.1 : ComboBox2.Text = k_val
+        If k_val > 15 Then k_val = 15 : ComboBox2.Text = k_val
         '-----------------------------------------------
         '-----------------------------------------------
-        Dim Ztestgml1 As Single
-        Dim Ztestgml2 As Single
-        Dim Ztestgml3 As Single
-        Dim Htestgml As Single
-        Dim Ltestgml As Single
-        Dim Vlvp As Single
+        Dim z1_val As Single
+        Dim z2_val As Single
+        Dim z3_val As Single
+        Dim h_val As Single
+        Dim l_val As Single
+        Dim vent_val As Single
         Try
-            Ztestgml1 = CSng(CDec(z1.Text))
+            z1_val = CSng(CDec(z1.Text))
         Catch
-            Ztestgml1 = Val(z1.Text)
-            z1.Text = Ztestgml1
+            z1_val = Val(z1.Text)
+            z1.Text = z1_val
         End Try
-        Dim lvp1 As Single = Ztestgml1
-        If lvp1 < 0 Then lvp1 = 0 : z1.Text = lvp1
-        If lvp1 > 50 Then lvp1 = 50 : z1.Text = lvp1
+        If z1_val < 0 Then z1_val = 0 : z1.Text = z1_val
+        If z1_val > 50 Then z1_val = 50 : z1.Text = z1_val
         '-----------------------------------------------
         Try
-            Ztestgml2 = CSng(CDec(z2.Text))
+            z2_val = CSng(CDec(z2.Text))
         Catch
-            Ztestgml2 = Val(z2.Text)
-            z2.Text = Ztestgml2
+            z2_val = Val(z2.Text)
+            z2.Text = z2_val
         End Try
-        Dim lvp2 As Single = Ztestgml2
-        If lvp2 < 0 Then lvp2 = 0 : z2.Text = lvp2
-        If lvp2 > 50 Then lvp2 = 50 : z2.Text = lvp2
+        If z2_val < 0 Then z2_val = 0 : z2.Text = z2_val
+        If z2_val > 50 Then z2_val = 50 : z2.Text = z2_val
         '-----------------------------------------------
         Try
-            Ztestgml3 = CSng(CDec(z3.Text))
+            z3_val = CSng(CDec(z3.Text))
         Catch
-            Ztestgml3 = Val(z3.Text)
-            z3.Text = Ztestgml3
+            z3_val = Val(z3.Text)
+            z3.Text = z3_val
         End Try
-        Dim lvp3 As Single = Ztestgml3
-        If lvp3 < 0 Then lvp3 = 0 : z3.Text = lvp3
-        If lvp3 > 50 Then lvp3 = 50 : z3.Text = lvp3
+        If z3_val < 0 Then z3_val = 0 : z3.Text = z3_val
+        If z3_val > 50 Then z3_val = 50 : z3.Text = z3_val
         '-----------------------------------------------
         Try
-            Htestgml = CSng(CDec(H.Text))
+            h_val = CSng(CDec(H.Text))
         Catch
-            Htestgml = Val(H.Text)
-            H.Text = Htestgml
+            h_val = Val(H.Text)
+            H.Text = h_val
         End Try
-        Dim lvp4 As Single = Htestgml
-        If lvp4 < 0 Then lvp4 = 0 : H.Text = lvp4
-        If lvp4 > 100 Then lvp4 = 100 : H.Text = lvp4
+        If h_val < 0 Then h_val = 0 : H.Text = h_val
+        If h_val > 100 Then h_val = 100 : H.Text = h_val
         '-----------------------------------------------
         Try
-            Ltestgml = CSng(CDec(L.Text))
+            l_val = CSng(CDec(L.Text))
         Catch
-            Ltestgml = Val(L.Text)
-            L.Text = Ltestgml
+            l_val = Val(L.Text)
+            L.Text = l_val
         End Try
-        Dim lvp5 As Single = Ltestgml
-        If lvp5 < 0 Then lvp5 = 0 : L.Text = lvp5
-        If lvp5 > 100 Then lvp5 = 100 : L.Text = lvp5
+        If l_val < 0 Then l_val = 0 : L.Text = l_val
+        If l_val > 100 Then l_val = 100 : L.Text = l_val
         '-----------------------------------------------
         Try
-            Vlvp = CSng(CDec(vent.Text))
+            vent_val = CSng(CDec(vent.Text))
         Catch
-            Vlvp = Val(vent.Text)
-            vent.Text = Vlvp
+            vent_val = Val(vent.Text)
+            vent.Text = vent_val
         End Try
-        Dim lvp0 As Single = Vlvp
-        If lvp0 < 0 Then lvp0 = 0 : vent.Text = lvp0
-        If lvp0 > 2000 Then lvp0 = 2000 : vent.Text = lvp0
+        If vent_val < 0 Then vent_val = 0 : vent.Text = vent_val
+        If vent_val > 2000 Then vent_val = 2000 : vent.Text = vent_val
         '------------------------------------------------
         If (ComboBoxH.SelectedIndex = -1 Or ComboBoxL.SelectedIndex = -1) Then
             Test1 = 1
@@ -273,7 +261,7 @@ Public Class VE
         End If
 
         ' Checked last, so it overrides the selection result.
-        If Gmax = 0 Then Test1 = 2
+        If g_max = 0 Then Test1 = 2
 
     End Function
 

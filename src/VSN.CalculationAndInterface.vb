@@ -406,8 +406,7 @@ Partial Public Class VSN
     Private Function Test1() As Byte
         Dim g_val, o_val As Integer
         Dim v_val, t_val As Single
-        Dim o_lim As Integer
-        Dim g_max, v_lim, t_lim As Single
+        Dim g_max As Single
         Dim rez As Byte = 2
 
         Try
@@ -464,37 +463,34 @@ Partial Public Class VSN
 
         ' Speed is limited to 0.01..15, temperature to -120..120 and count to 0..5000. A box is
         ' rewritten only when its value is clamped.
-        v_lim = v_val
-        If v_lim < 0.01 Then
-            v_lim = 0.01F
-            X_vmax.Text = CStr(v_lim)
+        If v_val < 0.01 Then
+            v_val = 0.01F
+            X_vmax.Text = CStr(v_val)
         End If
-        If v_lim > 15 Then
-            v_lim = 15
-            X_vmax.Text = CStr(v_lim)
+        If v_val > 15 Then
+            v_val = 15
+            X_vmax.Text = CStr(v_val)
         End If
 
         ' Only the clamped speed feeds maxmax_g.
-        g_max = vdhvd.maxmax_g(v_lim)
+        g_max = vdhvd.maxmax_g(v_val)
 
-        t_lim = t_val
-        If t_lim < -120 Then
-            t_lim = -120
-            X_t.Text = CStr(t_lim)
+        If t_val < -120 Then
+            t_val = -120
+            X_t.Text = CStr(t_val)
         End If
-        If t_lim > 120 Then
-            t_lim = 120
-            X_t.Text = CStr(t_lim)
+        If t_val > 120 Then
+            t_val = 120
+            X_t.Text = CStr(t_val)
         End If
 
-        o_lim = o_val
-        If o_lim < 0 Then
-            o_lim = 0
-            onum.Text = CStr(o_lim)
+        If o_val < 0 Then
+            o_val = 0
+            onum.Text = CStr(o_val)
         End If
-        If o_lim > 5000 Then
-            o_lim = 5000
-            onum.Text = CStr(o_lim)
+        If o_val > 5000 Then
+            o_val = 5000
+            onum.Text = CStr(o_val)
         End If
 
         If X_Combo_A.SelectedIndex = -1 Or X_Combo_B.SelectedIndex = -1 Or X_Combo_C.SelectedIndex = -1 Or X_Combo_D.SelectedIndex = -1 Then

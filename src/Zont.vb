@@ -516,67 +516,60 @@ Public Class Zont
     Private Function Test1() As Byte
         Test1 = 2
         '''''g
-        Dim gZ As Integer
+        Dim g_val As Integer
         Try
-            gZ = CInt(CDec(g.Text))
+            g_val = CInt(CDec(g.Text))
         Catch
-            gZ = CInt(Val(g.Text))
-            g.Text = gZ
+            g_val = CInt(Val(g.Text))
+            g.Text = g_val
         End Try
         ''''vmax_a
-        Dim vmax_aZ As Single
+        Dim v_val As Single
         Try
-            vmax_aZ = CSng(CDec(vmax_a.Text))
+            v_val = CSng(CDec(vmax_a.Text))
         Catch
             ' Val reads only a period as the decimal point, so a comma is swapped before the
             ' fallback parse.
             vmax_a.Text = vmax_a.Text.Replace(",", ".")
-            vmax_aZ = Val(vmax_a.Text)
-            vmax_a.Text = vmax_aZ
+            v_val = Val(vmax_a.Text)
+            vmax_a.Text = v_val
         End Try
         ''''t
-        Dim tZ As Single
+        Dim t_val As Single
         Try
-            tZ = CSng(CDec(t.Text))
+            t_val = CSng(CDec(t.Text))
         Catch
             t.Text = t.Text.Replace(",", ".")
-            tZ = Val(t.Text)
-            t.Text = tZ
+            t_val = Val(t.Text)
+            t.Text = t_val
         End Try
         ''''onum
-        Dim onumZ As Integer
+        Dim o_val As Integer
         Try
-            onumZ = CInt(CDec(onum.Text))
+            o_val = CInt(CDec(onum.Text))
         Catch
-            onumZ = CInt(Val(onum.Text))
-            onum.Text = onumZ
+            o_val = CInt(Val(onum.Text))
+            onum.Text = o_val
         End Try
 
-        Dim vmax_aT, maxg As Single
+        Dim g_max As Single
         '''''''''''''''check
-        vmax_aT = vmax_aZ
         ' Velocity is clamped to 0.01–15 m/s before maxmax_g uses it. The airflow limit depends on
         ' the clamped value.
-        If vmax_aT < 0.01 Then vmax_aT = 0.01 : vmax_a.Text = vmax_aT
-        If vmax_aT > 15 Then vmax_aT = 15 : vmax_a.Text = vmax_aT
+        If v_val < 0.01 Then v_val = 0.01 : vmax_a.Text = v_val
+        If v_val > 15 Then v_val = 15 : vmax_a.Text = v_val
 
-        Dim gT As Integer
-        gT = gZ
-        maxg = vdhvd.maxmax_g(vmax_aT)
-        If gT < 0 Then gT = 0 : g.Text = gT
+        g_max = vdhvd.maxmax_g(v_val)
+        If g_val < 0 Then g_val = 0 : g.Text = g_val
         ' Airflow above what the velocity limit allows is cut down, and the box shows the cut
         ' value.
-        If gT > maxg Then gT = maxg : g.Text = gT
+        If g_val > g_max Then g_val = g_max : g.Text = g_val
 
-        Dim tT As Single
-        tT = tZ
-        If tT < -120 Then tT = -120 : t.Text = tT
-        If tT > 120 Then tT = 120 : t.Text = tT
+        If t_val < -120 Then t_val = -120 : t.Text = t_val
+        If t_val > 120 Then t_val = 120 : t.Text = t_val
 
-        Dim onumT As Integer
-        onumT = onumZ
-        If onumT < 0 Then onumT = 0 : onum.Text = onumT
-        If onumT > 5000 Then onumT = 5000 : onum.Text = onumT
+        If o_val < 0 Then o_val = 0 : onum.Text = o_val
+        If o_val > 5000 Then o_val = 5000 : onum.Text = o_val
         ' Returning 1 (no size chosen) still lets Calculate_A go on. Only 2 stops it.
         If ComboBox1.SelectedIndex = -1 Then
             Test1 = 1
@@ -584,7 +577,7 @@ Public Class Zont
             Test1 = 0
         End If
         ' A zero airflow limit overrides the result above and stops the sizing.
-        If maxg = 0 Then Test1 = 2
+        If g_max = 0 Then Test1 = 2
     End Function
 
     Private Function Test2() As Byte
