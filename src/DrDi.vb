@@ -48,9 +48,9 @@ Public Class DrDi
         End Select
 
         ComboBox1.Items.Clear()
-        Dim gf As Object
-        For Each gf In vdhvd.ComboBox1.Items
-            ComboBox1.Items.Add(gf)
+        Dim item As Object
+        For Each item In vdhvd.ComboBox1.Items
+            ComboBox1.Items.Add(item)
         Next
         PrObr()
 

@@ -41,8 +41,8 @@ Public Class Logic
             Case 1, 2
                 VeP.Enabled = True
                 ComboBox2.Items.Clear()
-                For Each _ATF In vdhvd.ComboBox2.Items
-                    ComboBox2.Items.Add(_ATF)
+                For Each sher In vdhvd.ComboBox2.Items
+                    ComboBox2.Items.Add(sher)
                 Next
                 ComboBox2.SelectedIndex = 0
                 poetag.Enabled = True
@@ -196,65 +196,52 @@ Public Class Logic
         Catch : ComboBox2.Text = ComboBox2.Text.Replace(",", ".") : vglH = Val(ComboBox2.Text) : ComboBox2.Text = vglH : End Try
         Try
             'ПРОВЕРКА ДАННЫХ СКОРОСТИ
-            Dim vmax As Single = vmaxLv
             ' Every clamp writes back to its text box. The code further down re-reads .Text (koL,
-            ' L, H, onum, vmaxL, g_vsas, g_vibr) rather than these local copies.
-            If vmax < 0.01 Then vmax = 0.01 : vmaxL.Text = vmax
-            If vmax > 15 Then vmax = 15 : vmaxL.Text = vmax
+            ' L, H, onum, vmaxL, g_vsas, g_vibr) rather than these locals.
+            If vmaxLv < 0.01 Then vmaxLv = 0.01 : vmaxL.Text = vmaxLv
+            If vmaxLv > 15 Then vmaxLv = 15 : vmaxL.Text = vmaxLv
 
             'проверка данных KO KOL
-            Dim KoHp As Integer = koHv
-            Dim KoLp As Integer = koLv
-            Dim KpHp As Integer = kpHv
-            Dim KpLp As Integer = kpLv
-            If KoHp < 0 Then KoHp = 0 : koH.Text = KoHp Else If KoHp > 30 Then KoHp = 30 : koH.Text = KoHp
-            If KoLp < 0 Then KoLp = 0 : koL.Text = KoLp Else If KoLp > 30 Then KoLp = 30 : koL.Text = KoLp
-            If KpHp < 0 Then KpHp = 0 : kpH.Text = KpHp Else If KpHp > 30 Then KpHp = 30 : kpH.Text = KpHp
-            If KpLp < 0 Then KpLp = 0 : kpL.Text = KpLp Else If KpLp > 30 Then KpLp = 30 : kpL.Text = KpLp
+            If koHv < 0 Then koHv = 0 : koH.Text = koHv Else If koHv > 30 Then koHv = 30 : koH.Text = koHv
+            If koLv < 0 Then koLv = 0 : koL.Text = koLv Else If koLv > 30 Then koLv = 30 : koL.Text = koLv
+            If kpHv < 0 Then kpHv = 0 : kpH.Text = kpHv Else If kpHv > 30 Then kpHv = 30 : kpH.Text = kpHv
+            If kpLv < 0 Then kpLv = 0 : kpL.Text = kpLv Else If kpLv > 30 Then kpLv = 30 : kpL.Text = kpLv
 
             'проверка Hv L
-            Dim Hp As Single = Hv     'проверяем длины H и L
-            If Hp < 0 Then Hp = 0 : H.Text = Hp Else If Hp > 300 Then Hp = 300 : H.Text = Hp
-            Dim Lp As Single = Lv
-            If Lp < 0 Then Lp = 0 : L.Text = Lp Else If Lp > 300 Then Lp = 300 : L.Text = Lp
+            If Hv < 0 Then Hv = 0 : H.Text = Hv Else If Hv > 300 Then Hv = 300 : H.Text = Hv
+            If Lv < 0 Then Lv = 0 : L.Text = Lv Else If Lv > 300 Then Lv = 300 : L.Text = Lv
 
             'проверяем температуры
-            Dim t2p As Single = t2v
-            If t2p < -40 Then t2p = -40 : t2.Text = t2p Else If t2p > 60 Then t2p = 60 : t2.Text = t2p 'наружная температура
-            Dim tp As Single = tv
+            If t2v < -40 Then t2v = -40 : t2.Text = t2v Else If t2v > 60 Then t2v = 60 : t2.Text = t2v 'наружная температура
             ' Indoor temperature is kept at or above the outdoor one, then capped at 120.
-            If tp < t2p Then tp = t2p : t.Text = tp Else If tp > 120 Then tp = 120 : t.Text = tp 'температура притока
+            If tv < t2v Then tv = t2v : t.Text = tv Else If tv > 120 Then tv = 120 : t.Text = tv 'температура притока
 
             'проверяем высоту над ур. моря onum
-            Dim onump As Integer = onumv
-            If onump < 0 Then onump = 0 : onum.Text = onump Else If onump > 5000 Then onump = 5000 : onum.Text = onump
+            If onumv < 0 Then onumv = 0 : onum.Text = onumv Else If onumv > 5000 Then onumv = 5000 : onum.Text = onumv
 
             'проверяем шероховатость
-            Dim vglHp As Single = vglH
-            If vglHp < 0.1 Then vglHp = 0.1 : ComboBox2.Text = vglHp Else If vglHp > 15 Then vglHp = 15 : ComboBox2.Text = vglHp 'коэфф. шерох. вентканалов
+            If vglH < 0.1 Then vglH = 0.1 : ComboBox2.Text = vglH Else If vglH > 15 Then vglH = 15 : ComboBox2.Text = vglH 'коэфф. шерох. вентканалов
 
             'ПРОВЕРЯЕМ НЕ МЕНЬШЕ ЛИ ЧЕМ НАХОДИТСЯ В ИСХОДНИКАХ ЗНАЧЕНИЕ СКОРОСТИ VMAX
             vdhvd.Find_tips = 0 'вид исходника - круглый
             ' maxmax_g is called once per shape, with Find_tips set first. A result of 0 means no
             ' duct of that shape carries air at vmax, and the run stops.
-            Dim Gmaxkr As Single = vdhvd.maxmax_g(vmax)
+            Dim Gmaxkr As Single = vdhvd.maxmax_g(vmaxLv)
             vdhvd.Find_tips = 1 'вид исходника - прямоугольный
-            Dim Gmaxpr As Single = vdhvd.maxmax_g(vmax)
+            Dim Gmaxpr As Single = vdhvd.maxmax_g(vmaxLv)
 
             If Gmaxkr = 0 Then ErrMes("ОШИБКА: Нет круглых воздуховодов!" & vbCrLf & "Расширьте перечень!") : Exit Sub
             If Gmaxpr = 0 Then ErrMes("ОШИБКА: Нет прямоугольных воздуховодов!" & vbCrLf & "Расширьте перечень!") : Exit Sub
 
             'ПРОВЕРЯЕМ НЕ МЕНЬШЕ ЛИ ЧЕМ 20
-            Dim ovd_avas As Integer = g_vsasv
-            Dim ovd_apr As Integer = g_fibrv
             ' 20 m³/h is the smallest device flow accepted.
-            If ovd_avas < 20 Then ovd_avas = 20 : g_vsas.Text = ovd_avas
-            If ovd_apr < 20 Then ovd_apr = 20 : g_vibr.Text = ovd_apr
+            If g_vsasv < 20 Then g_vsasv = 20 : g_vsas.Text = g_vsasv
+            If g_fibrv < 20 Then g_fibrv = 20 : g_vibr.Text = g_fibrv
             'проверяем не больше ли чем расчетный расход воздуха в исходниках
-            If ovd_avas > Gmaxkr Then ovd_avas = Gmaxkr : g_vsas.Text = ovd_avas
-            If ovd_apr > Gmaxkr Then ovd_apr = Gmaxkr : g_vibr.Text = ovd_apr
-            If ovd_avas > Gmaxpr Then ovd_avas = Gmaxpr : g_vsas.Text = ovd_avas
-            If ovd_apr > Gmaxpr Then ovd_apr = Gmaxpr : g_vibr.Text = ovd_apr
+            If g_vsasv > Gmaxkr Then g_vsasv = Gmaxkr : g_vsas.Text = g_vsasv
+            If g_fibrv > Gmaxkr Then g_fibrv = Gmaxkr : g_vibr.Text = g_fibrv
+            If g_vsasv > Gmaxpr Then g_vsasv = Gmaxpr : g_vsas.Text = g_vsasv
+            If g_fibrv > Gmaxpr Then g_fibrv = Gmaxpr : g_vibr.Text = g_fibrv
 
             ''ВЫЧИСЛЯЕМ ВЕЛИЧИНЫ
             Dim Zimapodchet As Boolean
@@ -305,14 +292,14 @@ Public Class Logic
                     kpsTROK_mag = Convert.ToInt16(CDec(kpH.Text))
                     L_mag = CDec(H.Text)
                     If krugH.Checked = True Then form_mag = 0 Else form_mag = 1
-                    sher_mag = vglHp
+                    sher_mag = vglH
                     m_v_m = "Вертикальная часть магистрали сети воздуховодов "
                 Case 2 '"Вертикальная разводка"
                     kotvl_vetv = Convert.ToInt16(CDec(koH.Text))
                     kpsTROK_vetv = Convert.ToInt16(CDec(kpH.Text))
                     L_vetv = CDec(H.Text)
                     If krugH.Checked = True Then form_vetv = 0 Else form_vetv = 1
-                    sherval = vglHp
+                    sherval = vglH
                     ina = "Вертикальная часть магистрали сети воздуховодов "
                     kotvl_mag = Convert.ToInt16(CDec(koL.Text))
                     kpsTROK_mag = Convert.ToInt16(CDec(kpL.Text))
@@ -545,39 +532,39 @@ Public Class Logic
         Dim gnext, Rsuminsec As Decimal
         gnext = 0 : Rsuminsec = 0
         'ПЕРЕКЛЮЧАТЕЛЬ ТИПА ПИТАЩЕГО ВОЗДУХОВОДА
-        For suck As Int16 = 0 To UBound(kom, 1)
-            itog.m = itog.m & suck + 1 & ")-----------------------------------------------------------------------------------------------------------------------------------" & vbCrLf
+        For uchastok As Int16 = 0 To UBound(kom, 1)
+            itog.m = itog.m & uchastok + 1 & ")-----------------------------------------------------------------------------------------------------------------------------------" & vbCrLf
             ' Flow grows by one branch per segment toward the fan end. For example, minn 200 and
             ' vstoronu 300 give 200, 500 and 800 m³/h over three segments.
-            kom(suck) = Math.Round(minn + vstoronu * suck, 1)
-            If suck > 0 Then
+            kom(uchastok) = Math.Round(minn + vstoronu * uchastok, 1)
+            If uchastok > 0 Then
                 gnext = vdhvd.OUT_S
                 Rsuminsec = vdhvd.OUT_Z
             End If
-            vdhvd.IN_G = Convert.ToInt32(kom(suck))
+            vdhvd.IN_G = Convert.ToInt32(kom(uchastok))
             vdhvd.Calculate_IN(-1, 0)
             ' OUT_R is multiplied by the segment length RDlin, so it is taken per metre of duct.
-            Pdinam(suck) = Math.Round(vdhvd.OUT_R * RDlin, 1)
+            Pdinam(uchastok) = Math.Round(vdhvd.OUT_R * RDlin, 1)
 
             'коэф-т дин. сопрот.
-            If suck > 0 Then
+            If uchastok > 0 Then
 
                 RGs = gnext / vdhvd.OUT_S
                 RGst = gstart / vdhvd.OUT_S
                 ' Ry is the branch share of this segment's flow. It stays below 1 only while minn
                 ' is above zero. At Ry = 1 the Decimal division by 1 - Ry throws, and calculate
                 ' shows its generic error.
-                Ry = vstoronu / kom(suck)
+                Ry = vstoronu / kom(uchastok)
                 ' konf False (exhaust) selects the diffuser formulas. True (supply) selects the
                 ' confuser formula, which is the same for both shapes.
                 If konf = False Then 'диффузор
                     Select Case sech
                         Case 0 'формула 1)
                             itog.m = itog.m & "Узел ответвления(диффузор) круглого сечения `ВСН 353-86 ф-ла.№1`"
-                            Rtot(suck) = (1 - RGs ^ 0.5 + 0.5 * Ry + 0.05) * (1.7 + (1 / (2 * RGst) - 1) * Ry - ((RGs + RGst) * Ry) ^ 0.5) * (RGs / (1 - Ry)) ^ 2
+                            Rtot(uchastok) = (1 - RGs ^ 0.5 + 0.5 * Ry + 0.05) * (1.7 + (1 / (2 * RGst) - 1) * Ry - ((RGs + RGst) * Ry) ^ 0.5) * (RGs / (1 - Ry)) ^ 2
                         Case 1
                             itog.m = itog.m & "Узел ответвления(диффузор) прямоуг. сечения `ВСН 353-86 ф-ла.№7`"
-                            Rtot(suck) = ((1 - RGs) + 0.5 * Ry + 0.05) * (1.5 + (1 / (2 * RGst) - 1) * Ry - ((RGs + RGst) * Ry) ^ 0.5) * (RGs / (1 - Ry)) ^ 2
+                            Rtot(uchastok) = ((1 - RGs) + 0.5 * Ry + 0.05) * (1.5 + (1 / (2 * RGst) - 1) * Ry - ((RGs + RGst) * Ry) ^ 0.5) * (RGs / (1 - Ry)) ^ 2
                     End Select
                 Else
                     If konf = True Then 'конфузор
@@ -587,18 +574,18 @@ Public Class Logic
                             Case 1
                                 itog.m = itog.m & "Узел ответвления(конфузор) прямоуг. сечения `ВСН 353-86 ф-ла.№3`"
                         End Select
-                        Rtot(suck) = 0.45 * (RGs / (1 - Ry)) ^ 2 + (0.6 - 1.7 * RGs) * RGs / (1 - Ry) - (0.25 - 0.9 * RGs ^ 2) + 0.19 * (1 - Ry) / RGs
+                        Rtot(uchastok) = 0.45 * (RGs / (1 - Ry)) ^ 2 + (0.6 - 1.7 * RGs) * RGs / (1 - Ry) - (0.25 - 0.9 * RGs ^ 2) + 0.19 * (1 - Ry) / RGs
                     End If
                 End If
-                Rtot(suck) = Math.Round(Rtot(suck), 2)
+                Rtot(uchastok) = Math.Round(Rtot(uchastok), 2)
                 ' The junction loss is ζ times the previous segment's OUT_Z, not the current one.
-                Pdz(suck) = Rtot(suck) * Rsuminsec
-                Pdz(suck) = Math.Round(Pdz(suck), 1)
-                itog.m = itog.m & " ζ=" & Rtot(suck) & " ΔP=" & Pdz(suck) & "[Па] " & vbCrLf
-                itog.v = itog.v + Pdz(suck)
+                Pdz(uchastok) = Rtot(uchastok) * Rsuminsec
+                Pdz(uchastok) = Math.Round(Pdz(uchastok), 1)
+                itog.m = itog.m & " ζ=" & Rtot(uchastok) & " ΔP=" & Pdz(uchastok) & "[Па] " & vbCrLf
+                itog.v = itog.v + Pdz(uchastok)
             End If
-            itog.m = itog.m & "Участок воздуховода " & vdhvd.OUT_name & " x " & RDlin & "[м]  L=" & kom(suck) & "[м³/ч]  v=" & vdhvd.OUT_V & "[м/с] ΔP=" & Pdinam(suck) & "[Па] " & vbCrLf
-            itog.v = itog.v + Pdinam(suck)
+            itog.m = itog.m & "Участок воздуховода " & vdhvd.OUT_name & " x " & RDlin & "[м]  L=" & kom(uchastok) & "[м³/ч]  v=" & vdhvd.OUT_V & "[м/с] ΔP=" & Pdinam(uchastok) & "[Па] " & vbCrLf
+            itog.v = itog.v + Pdinam(uchastok)
 
             ' This is skipped when kp is 0. kp is clamped to 0-30 upstream, so kpj is never
             ' negative.
@@ -607,17 +594,17 @@ Public Class Logic
                 Select Case sech
                     Case 0
                         itog.m = itog.m & "-отвода круглого сечения." & vdhvd.OUT_name
-                        zshR(suck) = 0.35
+                        zshR(uchastok) = 0.35
                     Case 1
                         itog.m = itog.m & "-отвода прямоуг. сечения." & vdhvd.OUT_name
-                        zshR(suck) = 0.25 * ((vdhvd.OUT_bbb / vdhvd.OUT_aaa) ^ 0.25) * (1.07 * 2.7182818 ^ (2 / (2 * (150 + vdhvd.OUT_bbb / 2) / vdhvd.OUT_bbb + 1)) - 1) ^ 2
-                        zshR(suck) = Math.Round(zshR(suck), 2)
+                        zshR(uchastok) = 0.25 * ((vdhvd.OUT_bbb / vdhvd.OUT_aaa) ^ 0.25) * (1.07 * 2.7182818 ^ (2 / (2 * (150 + vdhvd.OUT_bbb / 2) / vdhvd.OUT_bbb + 1)) - 1) ^ 2
+                        zshR(uchastok) = Math.Round(zshR(uchastok), 2)
                 End Select
                 ' Bend loss is ζ times OUT_Z times this segment's bend share kpj.
-                Rts(suck) = zshR(suck) * vdhvd.OUT_Z * kpj
-                Rts(suck) = Math.Round(Rts(suck), 1)
-                itog.m = itog.m & " ζ=" & zshR(suck) & " ΔP=" & Rts(suck) & "[Па] " & vbCrLf
-                itog.v = itog.v + Rts(suck)
+                Rts(uchastok) = zshR(uchastok) * vdhvd.OUT_Z * kpj
+                Rts(uchastok) = Math.Round(Rts(uchastok), 1)
+                itog.m = itog.m & " ζ=" & zshR(uchastok) & " ΔP=" & Rts(uchastok) & "[Па] " & vbCrLf
+                itog.v = itog.v + Rts(uchastok)
             End If
         Next
         itog.m = itog.m & "------------------------------------------------------------------------------------------------------------------------------------" & vbCrLf & _

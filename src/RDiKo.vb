@@ -189,10 +189,10 @@ Public Class RDiKo
         ComboBox1.Items.Clear()
         ComboBox2.Items.Clear()
 
-        Dim crg As Object
-        For Each crg In vdhvd.ComboBox1.Items
-            ComboBox1.Items.Add(crg)
-            ComboBox2.Items.Add(crg)
+        Dim item As Object
+        For Each item In vdhvd.ComboBox1.Items
+            ComboBox1.Items.Add(item)
+            ComboBox2.Items.Add(item)
         Next
     End Sub
 

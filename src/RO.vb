@@ -80,9 +80,9 @@ Public Class RO
 
         ' The size list is copied from vdhvd so the two lists keep the same indices.
         ComboBox1.Items.Clear()
-        Dim ita As Object
-        For Each ita In vdhvd.ComboBox1.Items
-            ComboBox1.Items.Add(ita)
+        Dim item As Object
+        For Each item In vdhvd.ComboBox1.Items
+            ComboBox1.Items.Add(item)
         Next
 
     End Sub
@@ -216,16 +216,16 @@ Public Class RO
     Private Sub rasch_BHR()
         If find_tips <> 1 Then Exit Sub
 
-        Dim itas As Object
-        itas = B_PO90.SelectedItem
+        Dim shirina As Object
+        shirina = B_PO90.SelectedItem
 
-        If itas < 0 Then
+        If shirina < 0 Then
             H_PO90.Text = 0
             R_PO90.Text = 0
-        ElseIf itas = vdhvd.OUT_aaa Then
+        ElseIf shirina = vdhvd.OUT_aaa Then
             H_PO90.Text = vdhvd.OUT_bbb
             R_PO90.Text = 150 + CInt(B_PO90.SelectedItem) / 2
-        ElseIf itas = vdhvd.OUT_bbb Then
+        ElseIf shirina = vdhvd.OUT_bbb Then
             H_PO90.Text = vdhvd.OUT_aaa
             R_PO90.Text = 150 + CInt(B_PO90.SelectedItem) / 2
         End If
@@ -256,7 +256,7 @@ Public Class RO
         Try
             g_val = Convert.ToInt32(CDec(g.Text))
         Catch
-            g_val = CInt(Val(g.Text))
+            g_val = Val(g.Text)
             g.Text = g_val
         End Try
 
@@ -267,7 +267,7 @@ Public Class RO
             ' Val reads only "." as the decimal separator, so commas are replaced before the
             ' fallback parse.
             vmax_a.Text = vmax_a.Text.Replace(",", ".")
-            v_val = CSng(Val(vmax_a.Text))
+            v_val = Val(vmax_a.Text)
             vmax_a.Text = v_val
         End Try
 
@@ -276,7 +276,7 @@ Public Class RO
             t_val = Convert.ToSingle(CDec(t.Text))
         Catch
             t.Text = t.Text.Replace(",", ".")
-            t_val = CSng(Val(t.Text))
+            t_val = Val(t.Text)
             t.Text = t_val
         End Try
 
@@ -284,7 +284,7 @@ Public Class RO
         Try
             o_val = Convert.ToInt32(CDec(onum.Text))
         Catch
-            o_val = CInt(Val(onum.Text))
+            o_val = Val(onum.Text)
             onum.Text = o_val
         End Try
 

@@ -74,15 +74,15 @@ Public Class RVV
         End Select
 
         ComboBox1.Items.Clear()
-        Dim a
-        For Each a In vdhvd.ComboBox1.Items
-            ComboBox1.Items.Add(a)
+        Dim item
+        For Each item In vdhvd.ComboBox1.Items
+            ComboBox1.Items.Add(item)
         Next
 
         ComboBox2.Items.Clear()
-        Dim b
-        For Each b In vdhvd.ComboBox2.Items
-            ComboBox2.Items.Add(b)
+        Dim sher
+        For Each sher In vdhvd.ComboBox2.Items
+            ComboBox2.Items.Add(sher)
         Next
         ' Throws if the roughness list came back empty.
         ComboBox2.SelectedIndex = 0

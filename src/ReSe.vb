@@ -151,7 +151,6 @@ Public Class ReSe
 
     Private Sub Calculate()
 
-        Dim rsk_resh As Boolean = True
         Test2()                                     'проверка правильность ввода коэф.живого сечения (0,05-0,95)
         ' If no section is selected yet, selection runs first; if the dynamic pressure is still
         ' zero, nothing is calculated.
@@ -174,9 +173,8 @@ Public Class ReSe
         Diam_Resh.Text = Decimal.Round(CDec(s_a.Text) * koeff_shir, 0)
         Select Case reshetka.Checked
 
-            ' Select Case compares reshetka.Checked with rsk_resh, which is always True, so this
-            ' branch runs for a mesh and the next one for a grille.
-            Case Not rsk_resh
+            ' This branch runs for a mesh and the next one for a grille.
+            Case False
                 'сетки
                 '----при входе в сетку (в транзитное отверстие)
                 'Коэф-ты
@@ -200,7 +198,7 @@ Public Class ReSe
                 'Сечения за сеткой
                 mes_Resh_vih.Text = Decimal.Round((CDec(z_a.Text) * CDec(kms_Resh_vih.Text)), 0)
 
-            Case rsk_resh
+            Case True
                 'решетки
                 '----при входе в решетку (в сторону входного участка)
                 'Коэф-ты

@@ -63,14 +63,14 @@ Public Class VE
         ' ComboBoxH mirrors vdhvdH.ComboBox1 item for item. Indices are passed between them both
         ' ways, so the order must match.
         ComboBoxH.Items.Clear()
-        For Each d As Object In vdhvdH.ComboBox1.Items
-            ComboBoxH.Items.Add(d)
-        Next d
+        For Each item As Object In vdhvdH.ComboBox1.Items
+            ComboBoxH.Items.Add(item)
+        Next item
 
         ComboBox2.Items.Clear()
-        For Each i As Object In vdhvdH.ComboBox2.Items
-            ComboBox2.Items.Add(i)
-        Next i
+        For Each sher As Object In vdhvdH.ComboBox2.Items
+            ComboBox2.Items.Add(sher)
+        Next sher
         ' Throws if the roughness list is empty. It also raises SelectedIndexChanged, which clears
         ' the result.
         ComboBox2.SelectedIndex = 0
@@ -89,9 +89,9 @@ Public Class VE
 
 
         ComboBoxL.Items.Clear()
-        For Each d As Object In vdhvdL.ComboBox1.Items
-            ComboBoxL.Items.Add(d)
-        Next d
+        For Each item As Object In vdhvdL.ComboBox1.Items
+            ComboBoxL.Items.Add(item)
+        Next item
 
     End Sub
 
@@ -304,17 +304,17 @@ Public Class VE
                 vdhvdL.Calculate_IN(-1, 0)
                 ComboBoxH.SelectedIndex = vdhvdH.ComboBox1.SelectedIndex
                 ComboBoxL.SelectedIndex = vdhvdL.ComboBox1.SelectedIndex
-                Dim muMuMu As Decimal
+                Dim sopr_seti As Decimal
                 ' The elbow coefficient z2 uses the OUT_Z of whichever run has the smaller OUT_S.
                 ' z3 always uses the vertical run and z1 always uses the horizontal run.
                 If vdhvdH.OUT_S < vdhvdL.OUT_S Then
-                    muMuMu = vdhvdH.OUT_Z * CDbl(z3.Text) + vdhvdH.OUT_R * CDbl(H.Text) + vdhvdH.OUT_Z * CDbl(z2.Text) + vdhvdL.OUT_R * CDbl(L.Text) + vdhvdL.OUT_Z * CDbl(z1.Text)
+                    sopr_seti = vdhvdH.OUT_Z * CDbl(z3.Text) + vdhvdH.OUT_R * CDbl(H.Text) + vdhvdH.OUT_Z * CDbl(z2.Text) + vdhvdL.OUT_R * CDbl(L.Text) + vdhvdL.OUT_Z * CDbl(z1.Text)
                 Else
-                    muMuMu = vdhvdH.OUT_Z * CDbl(z3.Text) + vdhvdH.OUT_R * CDbl(H.Text) + vdhvdL.OUT_Z * CDbl(z2.Text) + vdhvdL.OUT_R * CDbl(L.Text) + vdhvdL.OUT_Z * CDbl(z1.Text)
+                    sopr_seti = vdhvdH.OUT_Z * CDbl(z3.Text) + vdhvdH.OUT_R * CDbl(H.Text) + vdhvdL.OUT_Z * CDbl(z2.Text) + vdhvdL.OUT_R * CDbl(L.Text) + vdhvdL.OUT_Z * CDbl(z1.Text)
                 End If
                 ' Must come after the SelectedIndex assignments above, because a changed index
                 ' raises ComboBox_SelectedIndexChanged, which resets sums to 0.
-                sums.Text = Math.Round(muMuMu, 2)
+                sums.Text = Math.Round(sopr_seti, 2)
             Case 2
                 If test > 0 Then Exit Sub
                 vdhvdH.IN_G = g.Text
@@ -332,13 +332,13 @@ Public Class VE
                 vdhvdL.Calculate_IN(ComboBoxL.SelectedIndex, 0)
                 ComboBoxH.SelectedIndex = vdhvdH.ComboBox1.SelectedIndex
                 ComboBoxL.SelectedIndex = vdhvdL.ComboBox1.SelectedIndex
-                Dim muMuMu As Decimal
+                Dim sopr_seti As Decimal
                 If vdhvdH.OUT_S < vdhvdL.OUT_S Then
-                    muMuMu = vdhvdH.OUT_Z * CDbl(z3.Text) + vdhvdH.OUT_R * CDbl(H.Text) + vdhvdH.OUT_Z * CDbl(z2.Text) + vdhvdL.OUT_R * CDbl(L.Text) + vdhvdL.OUT_Z * CDbl(z1.Text)
+                    sopr_seti = vdhvdH.OUT_Z * CDbl(z3.Text) + vdhvdH.OUT_R * CDbl(H.Text) + vdhvdH.OUT_Z * CDbl(z2.Text) + vdhvdL.OUT_R * CDbl(L.Text) + vdhvdL.OUT_Z * CDbl(z1.Text)
                 Else
-                    muMuMu = vdhvdH.OUT_Z * CDbl(z3.Text) + vdhvdH.OUT_R * CDbl(H.Text) + vdhvdL.OUT_Z * CDbl(z2.Text) + vdhvdL.OUT_R * CDbl(L.Text) + vdhvdL.OUT_Z * CDbl(z1.Text)
+                    sopr_seti = vdhvdH.OUT_Z * CDbl(z3.Text) + vdhvdH.OUT_R * CDbl(H.Text) + vdhvdL.OUT_Z * CDbl(z2.Text) + vdhvdL.OUT_R * CDbl(L.Text) + vdhvdL.OUT_Z * CDbl(z1.Text)
                 End If
-                sums.Text = Math.Round(muMuMu, 2)
+                sums.Text = Math.Round(sopr_seti, 2)
             Case 3
                 If test > 0 Then Exit Sub
                 Dim g1 As Decimal
@@ -360,13 +360,13 @@ Public Class VE
                     vdhvdL.Calculate_IN(ComboBoxL.SelectedIndex, 0)
                     ComboBoxH.SelectedIndex = vdhvdH.ComboBox1.SelectedIndex
                     ComboBoxL.SelectedIndex = vdhvdL.ComboBox1.SelectedIndex
-                    Dim muMuMu As Decimal
+                    Dim sopr_seti As Decimal
                     If vdhvdH.OUT_S < vdhvdL.OUT_S Then
-                        muMuMu = vdhvdH.OUT_Z * CDbl(z3.Text) + vdhvdH.OUT_R * CDbl(H.Text) + vdhvdH.OUT_Z * CDbl(z2.Text) + vdhvdL.OUT_R * CDbl(L.Text) + vdhvdL.OUT_Z * CDbl(z1.Text)
+                        sopr_seti = vdhvdH.OUT_Z * CDbl(z3.Text) + vdhvdH.OUT_R * CDbl(H.Text) + vdhvdH.OUT_Z * CDbl(z2.Text) + vdhvdL.OUT_R * CDbl(L.Text) + vdhvdL.OUT_Z * CDbl(z1.Text)
                     Else
-                        muMuMu = vdhvdH.OUT_Z * CDbl(z3.Text) + vdhvdH.OUT_R * CDbl(H.Text) + vdhvdL.OUT_Z * CDbl(z2.Text) + vdhvdL.OUT_R * CDbl(L.Text) + vdhvdL.OUT_Z * CDbl(z1.Text)
+                        sopr_seti = vdhvdH.OUT_Z * CDbl(z3.Text) + vdhvdH.OUT_R * CDbl(H.Text) + vdhvdL.OUT_Z * CDbl(z2.Text) + vdhvdL.OUT_R * CDbl(L.Text) + vdhvdL.OUT_Z * CDbl(z1.Text)
                     End If
-                    sums.Text = Math.Round(muMuMu, 2)
+                    sums.Text = Math.Round(sopr_seti, 2)
                     If CDec(sums.Text) <= CDec(sump.Text) Then
                         Exit For
                     End If

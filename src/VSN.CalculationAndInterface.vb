@@ -224,13 +224,13 @@ Partial Public Class VSN
         X_Combo_B.Items.Clear()
         X_Combo_C.Items.Clear()
         X_Combo_D.Items.Clear()
-        Dim o As Object
+        Dim item As Object
 
-        For Each o In vdhvd.ComboBox1.Items
-            X_Combo_A.Items.Add(o)
-            X_Combo_B.Items.Add(o)
-            X_Combo_C.Items.Add(o)
-            X_Combo_D.Items.Add(o)
+        For Each item In vdhvd.ComboBox1.Items
+            X_Combo_A.Items.Add(item)
+            X_Combo_B.Items.Add(item)
+            X_Combo_C.Items.Add(item)
+            X_Combo_D.Items.Add(item)
         Next
 
         ' Both group boxes share the position (3, 3); only one of them is visible at a time.
@@ -413,28 +413,28 @@ Partial Public Class VSN
             ' CInt rounds half to even, so "2.5" is stored as 2.
             g_val = CInt(CDec(X_G_A.Text))
         Catch ex As Exception
-            g_val = CInt(Val(X_G_A.Text))
+            g_val = Val(X_G_A.Text)
             X_G_A.Text = CStr(g_val)
         End Try
 
         Try
             g_val = CInt(CDec(X_G_B.Text))
         Catch ex As Exception
-            g_val = CInt(Val(X_G_B.Text))
+            g_val = Val(X_G_B.Text)
             X_G_B.Text = CStr(g_val)
         End Try
 
         Try
             g_val = CInt(CDec(X_G_C.Text))
         Catch ex As Exception
-            g_val = CInt(Val(X_G_C.Text))
+            g_val = Val(X_G_C.Text)
             X_G_C.Text = CStr(g_val)
         End Try
 
         Try
             g_val = CInt(CDec(X_G_D.Text))
         Catch ex As Exception
-            g_val = CInt(Val(X_G_D.Text))
+            g_val = Val(X_G_D.Text)
             X_G_D.Text = CStr(g_val)
         End Try
 
@@ -442,7 +442,7 @@ Partial Public Class VSN
             v_val = CSng(CDec(X_vmax.Text))
         Catch ex As Exception
             X_vmax.Text = X_vmax.Text.Replace(",", ".")
-            v_val = CSng(Val(X_vmax.Text))
+            v_val = Val(X_vmax.Text)
             X_vmax.Text = CStr(v_val)
         End Try
 
@@ -450,14 +450,14 @@ Partial Public Class VSN
             t_val = CSng(CDec(X_t.Text))
         Catch ex As Exception
             X_t.Text = X_t.Text.Replace(",", ".")
-            t_val = CSng(Val(X_t.Text))
+            t_val = Val(X_t.Text)
             X_t.Text = CStr(t_val)
         End Try
 
         Try
             o_val = CInt(CDec(onum.Text))
         Catch ex As Exception
-            o_val = CInt(Val(onum.Text))
+            o_val = Val(onum.Text)
             onum.Text = CStr(o_val)
         End Try
 

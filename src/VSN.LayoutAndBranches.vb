@@ -350,8 +350,9 @@ Partial Public Class VSN
         ' value from an earlier run.
         find_sidea = 0
         ' Val reads the leading number and returns 0 for empty or non-numeric text, always using
-        ' "." as the decimal separator. CInt then rounds half to even, so 2.5 becomes 2.
-        vdhvd.IN_G = CInt(Val(X_G_A.Text))
+        ' "." as the decimal separator. The conversion to Integer then rounds half to even, so
+        ' 2.5 becomes 2.
+        vdhvd.IN_G = Val(X_G_A.Text)
         ' Unlike the airflow box, CInt and CSng on these boxes throw on empty or non-numeric text,
         ' and CSng follows the current culture's decimal separator.
         vdhvd.IN_H = CInt(onum.Text)
@@ -390,7 +391,7 @@ Partial Public Class VSN
     ''' otherwise the value left from an earlier run or 0.
     ''' </summary>
     Private Sub calculate_B(ByVal index As Short)
-        vdhvd.IN_G = CInt(Val(X_G_B.Text))
+        vdhvd.IN_G = Val(X_G_B.Text)
         vdhvd.IN_H = CInt(onum.Text)
         vdhvd.IN_T = CSng(X_t.Text)
         vdhvd.IN_MaxV = CSng(X_vmax.Text)
@@ -414,7 +415,7 @@ Partial Public Class VSN
     ''' calculate_A.
     ''' </summary>
     Private Sub calculate_C(ByVal index As Short)
-        vdhvd.IN_G = CInt(Val(X_G_C.Text))
+        vdhvd.IN_G = Val(X_G_C.Text)
         vdhvd.IN_H = CInt(onum.Text)
         vdhvd.IN_T = CSng(X_t.Text)
         vdhvd.IN_MaxV = CSng(X_vmax.Text)
@@ -435,7 +436,7 @@ Partial Public Class VSN
     ''' calculate_A.
     ''' </summary>
     Private Sub calculate_D(ByVal index As Short)
-        vdhvd.IN_G = CInt(Val(X_G_D.Text))
+        vdhvd.IN_G = Val(X_G_D.Text)
         vdhvd.IN_H = CInt(onum.Text)
         vdhvd.IN_T = CSng(X_t.Text)
         vdhvd.IN_MaxV = CSng(X_vmax.Text)

@@ -520,7 +520,7 @@ Public Class Zont
         Try
             g_val = CInt(CDec(g.Text))
         Catch
-            g_val = CInt(Val(g.Text))
+            g_val = Val(g.Text)
             g.Text = g_val
         End Try
         ''''vmax_a
@@ -548,7 +548,7 @@ Public Class Zont
         Try
             o_val = CInt(CDec(onum.Text))
         Catch
-            o_val = CInt(Val(onum.Text))
+            o_val = Val(onum.Text)
             onum.Text = o_val
         End Try
 

@@ -467,40 +467,39 @@ Public Class FVV
 
     Private Sub TestText()
         eto_podbor = True
-        Dim S_TEST As String
 
         Try
             IN_G = CInt(CDec(g.Text))
         Catch
-            IN_G = CInt(Val(g.Text))
+            IN_G = Val(g.Text)
             g.Text = IN_G
         End Try
 
         Try
             IN_MaxV = CSng(CDec(vmax.Text))
         Catch
-            S_TEST = vmax.Text : S_TEST = S_TEST.Replace(",", ".") : IN_MaxV = CDbl(Val(S_TEST))
+            IN_MaxV = Val(vmax.Text.Replace(",", "."))
             vmax.Text = CStr(IN_MaxV)
         End Try
 
         Try
             IN_T = CSng(CDec(t.Text))
         Catch
-            S_TEST = t.Text : S_TEST = S_TEST.Replace(",", ".") : IN_T = CDbl(Val(S_TEST))
+            IN_T = Val(t.Text.Replace(",", "."))
             t.Text = CStr(IN_T)
         End Try
 
         Try
             IN_H = CInt(CDec(onum.Text))
         Catch
-            IN_H = CInt(Val(onum.Text))
+            IN_H = Val(onum.Text)
             onum.Text = IN_H
         End Try
 
         Try
             IN_kSh = CSng(CDec(ComboBox2.Text))
         Catch
-            S_TEST = ComboBox2.Text : S_TEST = S_TEST.Replace(",", ".") : IN_kSh = CDbl(Val(S_TEST))
+            IN_kSh = Val(ComboBox2.Text.Replace(",", "."))
             ComboBox2.Text = CStr(IN_kSh)
         End Try
 
@@ -778,8 +777,7 @@ Public Class FVV
     Function maxmax_g(ByVal mv As Single) As Integer 'расчет максимально допустимого расхода
         ' mm² times m/s times 0.0036 gives m³/h. At 4 m/s with Ø1000 (785398 mm²) the limit is
         ' 11309.
-        Dim tt As Integer = Fix(mv * max_s() * 0.0036)
-        Return tt
+        Return Fix(mv * max_s() * 0.0036)
     End Function
 
     Private Function IntY3(ByVal Y1 As Decimal, ByVal Y2 As Decimal, ByVal X1 As Decimal, ByVal X2 As Decimal, ByVal X3 As Decimal) As Decimal
