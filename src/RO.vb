@@ -23,21 +23,21 @@ Public Class RO
         ' Code 1 still proceeds, so the button can pick a size with index -1.
         If Test1() > 1 Then Exit Sub
 
-        vdhvd.IN_G = CInt(g.Text)
-        vdhvd.IN_H = CInt(onum.Text)
-        vdhvd.IN_T = CSng(t.Text)
-        vdhvd.IN_MaxV = CSng(vmax_a.Text)
+        vdhvd.IN_G = g.Text
+        vdhvd.IN_H = onum.Text
+        vdhvd.IN_T = t.Text
+        vdhvd.IN_MaxV = vmax_a.Text
         vdhvd.IN_kSh = 0.1
         vdhvd.Calculate_IN(index, 0)
 
-        g.Text = CStr(vdhvd.OUT_G)
-        onum.Text = CStr(vdhvd.OUT_H)
-        t.Text = CStr(vdhvd.OUT_T)
-        vmax_a.Text = CStr(vdhvd.OUT_MaxV)
-        srasch_a.Text = CStr(vdhvd.OUT_Sisk)
-        z_a.Text = CStr(vdhvd.OUT_Z)
-        s_a.Text = CStr(vdhvd.OUT_S)
-        v_a.Text = CStr(vdhvd.OUT_V)
+        g.Text = vdhvd.OUT_G
+        onum.Text = vdhvd.OUT_H
+        t.Text = vdhvd.OUT_T
+        vmax_a.Text = vdhvd.OUT_MaxV
+        srasch_a.Text = vdhvd.OUT_Sisk
+        z_a.Text = vdhvd.OUT_Z
+        s_a.Text = vdhvd.OUT_S
+        v_a.Text = vdhvd.OUT_V
         ComboBox1.SelectedIndex = vdhvd.ComboBox1.SelectedIndex
 
         If find_tips = 1 Then
@@ -293,15 +293,15 @@ Public Class RO
         If v_val > 15 Then v_val = 15 : vmax_a.Text = v_val
         '---------Корректировка расхода----------------
         Dim g_max As Single = vdhvd.maxmax_g(v_val)
-        If g_val < 0 Then g_val = 0 : g.Text = CStr(g_val)
+        If g_val < 0 Then g_val = 0 : g.Text = g_val
         ' Flow is capped by the maximum that maxmax_g allows for the clamped velocity.
-        If g_val > g_max Then g_val = g_max : g.Text = CStr(g_val)
+        If g_val > g_max Then g_val = g_max : g.Text = g_val
         '------Проверка температуры-------------
-        If t_val < -120 Then t_val = -120 : t.Text = CStr(t_val)
-        If t_val > 120 Then t_val = 120 : t.Text = CStr(t_val)
+        If t_val < -120 Then t_val = -120 : t.Text = t_val
+        If t_val > 120 Then t_val = 120 : t.Text = t_val
         '----------------------------------------------------
-        If o_val < 0 Then o_val = 0 : onum.Text = CStr(o_val)
-        If o_val > 5000 Then o_val = 5000 : onum.Text = CStr(o_val)
+        If o_val < 0 Then o_val = 0 : onum.Text = o_val
+        If o_val > 5000 Then o_val = 5000 : onum.Text = o_val
 
         If ComboBox1.SelectedIndex = -1 Then
             Test1 = 1

@@ -160,7 +160,7 @@ Public Class RVV
             g = Convert.ToInt32(CDec(Me.g.Text))
         Catch
             g = Val(Me.g.Text)
-            Me.g.Text = CStr(g)
+            Me.g.Text = g
         End Try
 
         Try
@@ -168,7 +168,7 @@ Public Class RVV
         Catch
             Me.vmax.Text = Me.vmax.Text.Replace(",", ".")
             vmax = Val(Me.vmax.Text)
-            Me.vmax.Text = CStr(vmax)
+            Me.vmax.Text = vmax
         End Try
 
         Try
@@ -176,14 +176,14 @@ Public Class RVV
         Catch
             Me.t.Text = Me.t.Text.Replace(",", ".")
             t = Val(Me.t.Text)
-            Me.t.Text = CStr(t)
+            Me.t.Text = t
         End Try
 
         Try
             onum = Convert.ToInt32(CDec(Me.onum.Text))
         Catch
             onum = Val(Me.onum.Text)
-            Me.onum.Text = CStr(onum)
+            Me.onum.Text = onum
         End Try
 
         Try
@@ -191,7 +191,7 @@ Public Class RVV
         Catch
             Me.ComboBox2.Text = Me.ComboBox2.Text.Replace(",", ".")
             kst = Val(Me.ComboBox2.Text)
-            Me.ComboBox2.Text = CStr(kst)
+            Me.ComboBox2.Text = kst
         End Try
 
         ' Velocity is clamped before the flow check because the flow limit gmax is derived from
@@ -219,7 +219,7 @@ Public Class RVV
         Catch
             Me.sum.Text = Me.sum.Text.Replace(",", ".")
             sum = Val(Me.sum.Text)
-            Me.sum.Text = CStr(sum)
+            Me.sum.Text = sum
         End Try
 
         If sum < 0 Then sum = 0 : Me.sum.Text = sum
@@ -230,7 +230,7 @@ Public Class RVV
         Catch
             Me.L.Text = Me.L.Text.Replace(",", ".")
             L = Val(Me.L.Text)
-            Me.L.Text = CStr(L)
+            Me.L.Text = L
         End Try
 
         If L < 0 Then L = 0 : Me.L.Text = L

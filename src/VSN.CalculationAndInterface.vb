@@ -414,28 +414,28 @@ Partial Public Class VSN
             g_val = CInt(CDec(X_G_A.Text))
         Catch ex As Exception
             g_val = Val(X_G_A.Text)
-            X_G_A.Text = CStr(g_val)
+            X_G_A.Text = g_val
         End Try
 
         Try
             g_val = CInt(CDec(X_G_B.Text))
         Catch ex As Exception
             g_val = Val(X_G_B.Text)
-            X_G_B.Text = CStr(g_val)
+            X_G_B.Text = g_val
         End Try
 
         Try
             g_val = CInt(CDec(X_G_C.Text))
         Catch ex As Exception
             g_val = Val(X_G_C.Text)
-            X_G_C.Text = CStr(g_val)
+            X_G_C.Text = g_val
         End Try
 
         Try
             g_val = CInt(CDec(X_G_D.Text))
         Catch ex As Exception
             g_val = Val(X_G_D.Text)
-            X_G_D.Text = CStr(g_val)
+            X_G_D.Text = g_val
         End Try
 
         Try
@@ -443,7 +443,7 @@ Partial Public Class VSN
         Catch ex As Exception
             X_vmax.Text = X_vmax.Text.Replace(",", ".")
             v_val = Val(X_vmax.Text)
-            X_vmax.Text = CStr(v_val)
+            X_vmax.Text = v_val
         End Try
 
         Try
@@ -451,25 +451,25 @@ Partial Public Class VSN
         Catch ex As Exception
             X_t.Text = X_t.Text.Replace(",", ".")
             t_val = Val(X_t.Text)
-            X_t.Text = CStr(t_val)
+            X_t.Text = t_val
         End Try
 
         Try
             o_val = CInt(CDec(onum.Text))
         Catch ex As Exception
             o_val = Val(onum.Text)
-            onum.Text = CStr(o_val)
+            onum.Text = o_val
         End Try
 
         ' Speed is limited to 0.01..15, temperature to -120..120 and count to 0..5000. A box is
         ' rewritten only when its value is clamped.
         If v_val < 0.01 Then
             v_val = 0.01F
-            X_vmax.Text = CStr(v_val)
+            X_vmax.Text = v_val
         End If
         If v_val > 15 Then
             v_val = 15
-            X_vmax.Text = CStr(v_val)
+            X_vmax.Text = v_val
         End If
 
         ' Only the clamped speed feeds maxmax_g.
@@ -477,20 +477,20 @@ Partial Public Class VSN
 
         If t_val < -120 Then
             t_val = -120
-            X_t.Text = CStr(t_val)
+            X_t.Text = t_val
         End If
         If t_val > 120 Then
             t_val = 120
-            X_t.Text = CStr(t_val)
+            X_t.Text = t_val
         End If
 
         If o_val < 0 Then
             o_val = 0
-            onum.Text = CStr(o_val)
+            onum.Text = o_val
         End If
         If o_val > 5000 Then
             o_val = 5000
-            onum.Text = CStr(o_val)
+            onum.Text = o_val
         End If
 
         If X_Combo_A.SelectedIndex = -1 Or X_Combo_B.SelectedIndex = -1 Or X_Combo_C.SelectedIndex = -1 Or X_Combo_D.SelectedIndex = -1 Then

@@ -353,11 +353,11 @@ Partial Public Class VSN
         ' "." as the decimal separator. The conversion to Integer then rounds half to even, so
         ' 2.5 becomes 2.
         vdhvd.IN_G = Val(X_G_A.Text)
-        ' Unlike the airflow box, CInt and CSng on these boxes throw on empty or non-numeric text,
-        ' and CSng follows the current culture's decimal separator.
-        vdhvd.IN_H = CInt(onum.Text)
-        vdhvd.IN_T = CSng(X_t.Text)
-        vdhvd.IN_MaxV = CSng(X_vmax.Text)
+        ' Unlike the airflow box, these boxes convert with the current culture's decimal
+        ' separator and throw on empty or non-numeric text.
+        vdhvd.IN_H = onum.Text
+        vdhvd.IN_T = X_t.Text
+        vdhvd.IN_MaxV = X_vmax.Text
         ' The same fixed 0.1 is passed for every branch.
         vdhvd.IN_kSh = 0.1
         ' Branch A always gets 0 as the second argument, so its sizing never depends on an earlier
@@ -366,13 +366,13 @@ Partial Public Class VSN
         ' The inputs are echoed back before the result boxes are filled. Any echo that changes a
         ' box's text raises its TextChanged handler, which runs clear_XA, or all four clear_X
         ' routines for X_t and X_vmax.
-        X_G_A.Text = CStr(vdhvd.OUT_G)
-        onum.Text = CStr(vdhvd.OUT_H)
-        X_t.Text = CStr(vdhvd.OUT_T)
-        X_vmax.Text = CStr(vdhvd.OUT_MaxV)
-        X_s_A.Text = CStr(vdhvd.OUT_S)
-        X_v_A.Text = CStr(vdhvd.OUT_V)
-        X_din_A.Text = CStr(vdhvd.OUT_Z)
+        X_G_A.Text = vdhvd.OUT_G
+        onum.Text = vdhvd.OUT_H
+        X_t.Text = vdhvd.OUT_T
+        X_vmax.Text = vdhvd.OUT_MaxV
+        X_s_A.Text = vdhvd.OUT_S
+        X_v_A.Text = vdhvd.OUT_V
+        X_din_A.Text = vdhvd.OUT_Z
         ' Assigning a different SelectedIndex raises X_Combo_A_SelectedIndexChanged, which runs
         ' raschet_X_A and clear_X_ABCD after these results are written.
         X_Combo_A.SelectedIndex = vdhvd.ComboBox1.SelectedIndex
@@ -392,19 +392,19 @@ Partial Public Class VSN
     ''' </summary>
     Private Sub calculate_B(ByVal index As Short)
         vdhvd.IN_G = Val(X_G_B.Text)
-        vdhvd.IN_H = CInt(onum.Text)
-        vdhvd.IN_T = CSng(X_t.Text)
-        vdhvd.IN_MaxV = CSng(X_vmax.Text)
+        vdhvd.IN_H = onum.Text
+        vdhvd.IN_T = X_t.Text
+        vdhvd.IN_MaxV = X_vmax.Text
         ' Same fixed 0.1 as in calculate_A.
         vdhvd.IN_kSh = 0.1
         vdhvd.Calculate_IN(index, find_sidea)
-        X_G_B.Text = CStr(vdhvd.OUT_G)
-        onum.Text = CStr(vdhvd.OUT_H)
-        X_t.Text = CStr(vdhvd.OUT_T)
-        X_vmax.Text = CStr(vdhvd.OUT_MaxV)
-        X_s_B.Text = CStr(vdhvd.OUT_S)
-        X_v_B.Text = CStr(vdhvd.OUT_V)
-        X_din_B.Text = CStr(vdhvd.OUT_Z)
+        X_G_B.Text = vdhvd.OUT_G
+        onum.Text = vdhvd.OUT_H
+        X_t.Text = vdhvd.OUT_T
+        X_vmax.Text = vdhvd.OUT_MaxV
+        X_s_B.Text = vdhvd.OUT_S
+        X_v_B.Text = vdhvd.OUT_V
+        X_din_B.Text = vdhvd.OUT_Z
         ' Assigning a different SelectedIndex raises X_Combo_B_SelectedIndexChanged, which runs
         ' raschet_X_B and clear_X_ABCD.
         X_Combo_B.SelectedIndex = vdhvd.ComboBox1.SelectedIndex
@@ -416,18 +416,18 @@ Partial Public Class VSN
     ''' </summary>
     Private Sub calculate_C(ByVal index As Short)
         vdhvd.IN_G = Val(X_G_C.Text)
-        vdhvd.IN_H = CInt(onum.Text)
-        vdhvd.IN_T = CSng(X_t.Text)
-        vdhvd.IN_MaxV = CSng(X_vmax.Text)
+        vdhvd.IN_H = onum.Text
+        vdhvd.IN_T = X_t.Text
+        vdhvd.IN_MaxV = X_vmax.Text
         vdhvd.IN_kSh = 0.1
         vdhvd.Calculate_IN(index, find_sidea)
-        X_G_C.Text = CStr(vdhvd.OUT_G)
-        onum.Text = CStr(vdhvd.OUT_H)
-        X_t.Text = CStr(vdhvd.OUT_T)
-        X_vmax.Text = CStr(vdhvd.OUT_MaxV)
-        X_s_C.Text = CStr(vdhvd.OUT_S)
-        X_v_C.Text = CStr(vdhvd.OUT_V)
-        X_din_C.Text = CStr(vdhvd.OUT_Z)
+        X_G_C.Text = vdhvd.OUT_G
+        onum.Text = vdhvd.OUT_H
+        X_t.Text = vdhvd.OUT_T
+        X_vmax.Text = vdhvd.OUT_MaxV
+        X_s_C.Text = vdhvd.OUT_S
+        X_v_C.Text = vdhvd.OUT_V
+        X_din_C.Text = vdhvd.OUT_Z
         X_Combo_C.SelectedIndex = vdhvd.ComboBox1.SelectedIndex
         X_Combo_C.Tag = vdhvd.OUT_aaa
     End Sub
@@ -437,18 +437,18 @@ Partial Public Class VSN
     ''' </summary>
     Private Sub calculate_D(ByVal index As Short)
         vdhvd.IN_G = Val(X_G_D.Text)
-        vdhvd.IN_H = CInt(onum.Text)
-        vdhvd.IN_T = CSng(X_t.Text)
-        vdhvd.IN_MaxV = CSng(X_vmax.Text)
+        vdhvd.IN_H = onum.Text
+        vdhvd.IN_T = X_t.Text
+        vdhvd.IN_MaxV = X_vmax.Text
         vdhvd.IN_kSh = 0.1
         vdhvd.Calculate_IN(index, find_sidea)
-        X_G_D.Text = CStr(vdhvd.OUT_G)
-        onum.Text = CStr(vdhvd.OUT_H)
-        X_t.Text = CStr(vdhvd.OUT_T)
-        X_vmax.Text = CStr(vdhvd.OUT_MaxV)
-        X_s_D.Text = CStr(vdhvd.OUT_S)
-        X_v_D.Text = CStr(vdhvd.OUT_V)
-        X_din_D.Text = CStr(vdhvd.OUT_Z)
+        X_G_D.Text = vdhvd.OUT_G
+        onum.Text = vdhvd.OUT_H
+        X_t.Text = vdhvd.OUT_T
+        X_vmax.Text = vdhvd.OUT_MaxV
+        X_s_D.Text = vdhvd.OUT_S
+        X_v_D.Text = vdhvd.OUT_V
+        X_din_D.Text = vdhvd.OUT_Z
         X_Combo_D.SelectedIndex = vdhvd.ComboBox1.SelectedIndex
         X_Combo_D.Tag = vdhvd.OUT_aaa
     End Sub

@@ -479,14 +479,14 @@ Public Class FVV
             IN_MaxV = CSng(CDec(vmax.Text))
         Catch
             IN_MaxV = Val(vmax.Text.Replace(",", "."))
-            vmax.Text = CStr(IN_MaxV)
+            vmax.Text = IN_MaxV
         End Try
 
         Try
             IN_T = CSng(CDec(t.Text))
         Catch
             IN_T = Val(t.Text.Replace(",", "."))
-            t.Text = CStr(IN_T)
+            t.Text = IN_T
         End Try
 
         Try
@@ -500,7 +500,7 @@ Public Class FVV
             IN_kSh = CSng(CDec(ComboBox2.Text))
         Catch
             IN_kSh = Val(ComboBox2.Text.Replace(",", "."))
-            ComboBox2.Text = CStr(IN_kSh)
+            ComboBox2.Text = IN_kSh
         End Try
 
 
