@@ -108,7 +108,7 @@ Public Class DrDi
     End Sub
     Private Sub PrObr()
         If pryamaya_drd.Checked Then
-            labeldata_drd.Text = "Погасить" & Chr(13) & Chr(10) & "давление,Па"
+            labeldata_drd.Text = "Погасить" & vbCrLf & "давление,Па"
             zdiam_drd.Enabled = False
             zfnaf_drd.Enabled = False
             ' Only the area-ratio mode allows a comma in data_drd.
@@ -118,7 +118,7 @@ Public Class DrDi
             zdiam_drd.Enabled = True
             zfnaf_drd.Enabled = True
             If zdiam_drd.Checked Then
-                labeldata_drd.Text = "Диаметр отв." & Chr(13) & Chr(10) & "диафр.мм"
+                labeldata_drd.Text = "Диаметр отв." & vbCrLf & "диафр.мм"
                 data_drd.Tag = "0123456789"
             End If
             If zfnaf_drd.Checked Then

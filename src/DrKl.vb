@@ -597,7 +597,7 @@ Public Class DrKl
     Private Sub KPR(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles g.KeyPress, vmax_a.KeyPress, onum.KeyPress, t.KeyPress, data_drkl.KeyPress
         ' Lets through only characters listed in the control's Tag, plus backspace (8) and Enter
         ' (13).
-        If sender.Tag.ToString.Contains(e.KeyChar.ToString) Or (e.KeyChar = Chr(8) Or e.KeyChar = Chr(13)) Then e.Handled = False Else e.Handled = True
+        If sender.Tag.ToString.Contains(e.KeyChar.ToString) Or (e.KeyChar = ControlChars.Back Or e.KeyChar = ControlChars.Cr) Then e.Handled = False Else e.Handled = True
         ' Editing the damper input keeps the chosen section. Any other input clears the results,
         ' even for a rejected key.
         If data_drkl.Name = sender.name Then Exit Sub

@@ -721,7 +721,7 @@ Public Class Logic
     End Sub
     Private Sub KPR(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles t.KeyPress, t2.KeyPress, vmaxL.KeyPress, g_vibr.KeyPress, onum.KeyPress, g_vsas.KeyPress, L.KeyPress, H.KeyPress, koH.KeyPress, kpH.KeyPress, koL.KeyPress, kpL.KeyPress, ComboBox2.KeyPress
         ' Tag lists the characters each box accepts; backspace (8) and Enter (13) always pass.
-        If sender.Tag.ToString.Contains(e.KeyChar.ToString) Or e.KeyChar = Chr(8) Or e.KeyChar = Chr(13) Then e.Handled = False Else e.Handled = True
+        If sender.Tag.ToString.Contains(e.KeyChar.ToString) Or e.KeyChar = ControlChars.Back Or e.KeyChar = ControlChars.Cr Then e.Handled = False Else e.Handled = True
         clear_vv()
     End Sub
     Private Sub Decimaler(ByVal sender As Object, ByVal e As System.EventArgs) Handles t.Leave, vmaxL.Leave, t2.Leave, onum.Leave, g_vibr.Leave, g_vsas.Leave, L.Leave, H.Leave, koH.Leave, kpH.Leave, koL.Leave, kpL.Leave, ComboBox2.Leave

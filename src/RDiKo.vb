@@ -206,7 +206,7 @@ Public Class RDiKo
 
     Private Sub KPR(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles vmax_a.KeyPress, vmax_b.KeyPress, g.KeyPress, t.KeyPress, onum.KeyPress
         ' Tag lists the characters each box accepts. Backspace and Enter always pass.
-        If sender.Tag.ToString.Contains(e.KeyChar.ToString) Or (e.KeyChar = Chr(8) Or e.KeyChar = ChrW(Keys.Enter)) Then
+        If sender.Tag.ToString.Contains(e.KeyChar.ToString) Or (e.KeyChar = ControlChars.Back Or e.KeyChar = ChrW(Keys.Enter)) Then
             e.Handled = False
         Else : e.Handled = True
         End If

@@ -106,7 +106,7 @@ Public Class RO
     Private Sub KPR(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles onum.KeyPress, g.KeyPress, t.KeyPress, vmax_a.KeyPress
         ' Tag holds the allowed characters; Backspace (8) and Enter (13) always pass. Any
         ' keystroke clears results so stale output is never shown.
-        If sender.Tag.ToString.Contains(e.KeyChar.ToString) Or e.KeyChar = Chr(8) Or e.KeyChar = Chr(13) Then
+        If sender.Tag.ToString.Contains(e.KeyChar.ToString) Or e.KeyChar = ControlChars.Back Or e.KeyChar = ControlChars.Cr Then
             e.Handled = False
         Else
             e.Handled = True

@@ -46,7 +46,7 @@ Public Class Zont
     Private Sub KPR(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles vmax_a.KeyPress, onum.KeyPress, g.KeyPress, t.KeyPress
         ' Tag holds the characters each box accepts. Backspace and Enter are always let through.
         ' Only t accepts a minus sign.
-        If sender.Tag.ToString().Contains(e.KeyChar.ToString()) Or e.KeyChar = Chr(8) Or e.KeyChar = vbCr Then
+        If sender.Tag.ToString().Contains(e.KeyChar.ToString()) Or e.KeyChar = ControlChars.Back Or e.KeyChar = vbCr Then
             e.Handled = False
         Else
             e.Handled = True

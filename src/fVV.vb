@@ -381,7 +381,7 @@ Public Class FVV
 
     Private Sub KPR(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles g.KeyPress, t.KeyPress, vmax.KeyPress, onum.KeyPress, ComboBox2.KeyPress
         ' Tag lists the allowed characters. Backspace (8) and Enter (13) always pass.
-        If sender.Tag.ToString.Contains(e.KeyChar.ToString) Or (e.KeyChar = ChrW(8) Or e.KeyChar = ChrW(13)) Then
+        If sender.Tag.ToString.Contains(e.KeyChar.ToString) Or (e.KeyChar = ControlChars.Back Or e.KeyChar = ControlChars.Cr) Then
             e.Handled = False
         Else
             e.Handled = True
