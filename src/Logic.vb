@@ -159,9 +159,9 @@ Public Class Logic
         Try : g_vsasv = Convert.ToInt32(CDec(g_vsas.Text))   'Конвертируем в целочисленное значение
         Catch : g_vsasv = Val(g_vsas.Text) : g_vsas.Text = g_vsasv : End Try
 
-        Dim g_fibrv As Integer
-        Try : g_fibrv = Convert.ToInt32(CDec(g_vibr.Text))   'Конвертируем в целочисленное значение
-        Catch : g_fibrv = Val(g_vibr.Text) : g_vibr.Text = g_fibrv : End Try
+        Dim g_vibrv As Integer
+        Try : g_vibrv = Convert.ToInt32(CDec(g_vibr.Text))   'Конвертируем в целочисленное значение
+        Catch : g_vibrv = Val(g_vibr.Text) : g_vibr.Text = g_vibrv : End Try
 
         Dim Hv As Single
         Try : Hv = Convert.ToSingle(CDec(H.Text))
@@ -236,12 +236,12 @@ Public Class Logic
             'ПРОВЕРЯЕМ НЕ МЕНЬШЕ ЛИ ЧЕМ 20
             ' 20 m³/h is the smallest device flow accepted.
             If g_vsasv < 20 Then g_vsasv = 20 : g_vsas.Text = g_vsasv
-            If g_fibrv < 20 Then g_fibrv = 20 : g_vibr.Text = g_fibrv
+            If g_vibrv < 20 Then g_vibrv = 20 : g_vibr.Text = g_vibrv
             'проверяем не больше ли чем расчетный расход воздуха в исходниках
             If g_vsasv > Gmaxkr Then g_vsasv = Gmaxkr : g_vsas.Text = g_vsasv
-            If g_fibrv > Gmaxkr Then g_fibrv = Gmaxkr : g_vibr.Text = g_fibrv
+            If g_vibrv > Gmaxkr Then g_vibrv = Gmaxkr : g_vibr.Text = g_vibrv
             If g_vsasv > Gmaxpr Then g_vsasv = Gmaxpr : g_vsas.Text = g_vsasv
-            If g_fibrv > Gmaxpr Then g_fibrv = Gmaxpr : g_vibr.Text = g_fibrv
+            If g_vibrv > Gmaxpr Then g_vibrv = Gmaxpr : g_vibr.Text = g_vibrv
 
             ''ВЫЧИСЛЯЕМ ВЕЛИЧИНЫ
             Dim Zimapodchet As Boolean
